@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ChartPv1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents RevLimit1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelRevLimit1 As System.Windows.Forms.Label
+    Friend WithEvents RevLimit2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelRevLimit2 As System.Windows.Forms.Label
+    Friend WithEvents PanelCopyUpDown1 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCopyUpDown2 As System.Windows.Forms.Panel
+    Friend WithEvents PrintPowerJetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintPowerValveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IgnitionTest As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ButtonIgnitionTest As System.Windows.Forms.Button
+    Friend WithEvents EnablePj1 As System.Windows.Forms.CheckBox
+    Friend WithEvents EnablePj2Pwm As System.Windows.Forms.CheckBox
+    Friend WithEvents EnablePj1Pwm As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPj1_G3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPj1_G1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPj1_G2 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelPj1G As System.Windows.Forms.Label
+    Friend WithEvents LabelPj2G As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxPj2_G3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPj2_G1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPj2_G2 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelPv1G As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxPv1_G1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPv1_G2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPv1_G3 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelPv2G As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxPv2_G1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPv2_G2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPv2_G3 As System.Windows.Forms.CheckBox
+    Friend WithEvents PanelIgn1_G As System.Windows.Forms.Panel
+    Friend WithEvents LabelIgn1_G As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxIgn1_G3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxIgn1_G1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxIgn1_G2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxIgn1_G5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxIgn1_G4 As System.Windows.Forms.CheckBox
+    Friend WithEvents PanelIgn2_G As System.Windows.Forms.Panel
+    Friend WithEvents CheckBoxIgn2_G5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxIgn2_G4 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelIgn2_G As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxIgn2_G3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxIgn2_G1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxIgn2_G2 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents LabelReadProtected As System.Windows.Forms.Label
+    Friend WithEvents ReadProtectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnableReadProtectionToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class
