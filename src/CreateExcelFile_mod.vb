@@ -248,11 +248,10 @@ Module createExcelFile_mod
     End Sub
 
     ''' <summary>
-    ''' Same layout as DrawBollean, with a number format applied to the value cell. Because variable
-    ''' is Integer, each caller's NumericUpDown Decimal value is converted to a whole number when
-    ''' passed in.
+    ''' Same layout as DrawBollean, with a number format applied to the value cell, which keeps the
+    ''' caller's NumericUpDown Decimal value as it is.
     ''' </summary>
-    Private Sub DrawVariable(verticalPos As Byte, horizontalPos As Byte, numberFormat As String, variable As Integer, text As String)
+    Private Sub DrawVariable(verticalPos As Byte, horizontalPos As Byte, numberFormat As String, variable As Decimal, text As String)
         workSheet.Cells(verticalPos, horizontalPos).Style.HorizontalAlignment = Style.ExcelHorizontalAlignment.Center
         workSheet.Cells(verticalPos, horizontalPos).Style.Numberformat.Format = numberFormat
         workSheet.Cells(verticalPos, horizontalPos).Style.Border.BorderAround(Style.ExcelBorderStyle.Thin)
@@ -497,6 +496,7 @@ Module createExcelFile_mod
                     readAngleData(Form1.Ign2AngleTps3, 10, 2, nrIgnMapPositions)
                     readAngleData(Form1.Ign2AngleTps4, 9, 2, nrIgnMapPositions)
                     readAngleData(Form1.Ign2AngleTps5, 8, 2, nrIgnMapPositions)
+                    readTpsData(Form1.Ign2Tps, 13, 2, nrIgnTpsPositions)
 
                     Form1.NrIgnPointsMap2.Value = CDec(workSheet.Cells("D14").Value)
 

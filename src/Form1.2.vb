@@ -156,7 +156,7 @@ Partial Public Class Form1
     ''' Refuses to save unless every Control* check returns 0. A return of 1 names the map to fix
     ''' and leaves the file untouched.
     ''' </summary>
-    Private Sub SaveToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub SaveToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem1.Click
         If ControlTpsPoints() = 1 Then
             MsgBox("Check TPS points in ignition map #1!", vbOKOnly, "Error!")
         ElseIf ControlRpmPointsMap1() = 1 Then
@@ -203,7 +203,7 @@ Partial Public Class Form1
     ''' requires the text before the first ";" to be exactly PDCI-15VT. It then drops everything up
     ''' to the first ":" and passes the rest to ShowCalibration.
     ''' </summary>
-    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         Dim strData As String = ""
         Dim ptr As UInteger
         Dim myTest As String
@@ -270,7 +270,7 @@ Partial Public Class Form1
     ''' Writes the on-screen calibration to the device EEPROM byte by byte from address 0. It then
     ''' reads the data back and applies it only if the read-back matches.
     ''' </summary>
-    Private Sub ButtonProgram_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonProgram_Click(sender As Object, e As EventArgs) Handles ButtonProgram.Click
         Dim strData As String = ""
         Dim i As UInteger
         Dim j As UInteger
@@ -404,7 +404,7 @@ endsub:
     ''' Reads the calibration from the device twice and accepts it only when both reads are equal,
     ''' then shows it in the map controls.
     ''' </summary>
-    Private Sub ButtonRead_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonRead_Click(sender As Object, e As EventArgs) Handles ButtonRead.Click
         Dim strData As String
 
         If ftConnectStatus = 0 Then GoTo endsub
@@ -485,7 +485,7 @@ endsub:
     ''' present and waits for CTS before identifying the ignition unit. Last, it updates the status
     ''' boxes and buttons.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Dim ftTemp As FT_STATUS
         Dim txt As String
 
@@ -622,7 +622,7 @@ end_tmr:
         FormMonitor.Show()
     End Sub
 
-    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         FormAbout.Show()
     End Sub
 

@@ -335,13 +335,13 @@ Partial Public Class Form1
         FormDescription.Show()
     End Sub
 
-    Private Sub ImportExcelFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportExcelFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportExcelFileToolStripMenuItem.Click
 
         importExcelFile()
 
     End Sub
 
-    Private Sub ExportExcelFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportExcelFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportExcelFileToolStripMenuItem.Click
 
         createExcelFile()
 

@@ -52,4 +52,6 @@ Partial Class Form1
     Friend WithEvents LabelReadProtected As System.Windows.Forms.Label
     Friend WithEvents ReadProtectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EnableReadProtectionToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportExcelFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportExcelFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -12,6 +12,8 @@ Partial Class Form1
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ExportExcelFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ImportExcelFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintIgnitionMap1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintIgnitionMap2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -506,7 +508,7 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.SaveToolStripMenuItem1, Me.ToolStripSeparator1, Me.PrintToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.SaveToolStripMenuItem1, Me.ToolStripSeparator1, Me.ExportExcelFileToolStripMenuItem, Me.ImportExcelFileToolStripMenuItem, Me.PrintToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, NrOfControls)
         Me.FileToolStripMenuItem.Text = "File"
@@ -527,6 +529,18 @@ Partial Class Form1
         '
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(111, 6)
+        '
+        'ExportExcelFileToolStripMenuItem
+        '
+        Me.ExportExcelFileToolStripMenuItem.Name = "ExportExcelFileToolStripMenuItem"
+        Me.ExportExcelFileToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.ExportExcelFileToolStripMenuItem.Text = "Export Excel File"
+        '
+        'ImportExcelFileToolStripMenuItem
+        '
+        Me.ImportExcelFileToolStripMenuItem.Name = "ImportExcelFileToolStripMenuItem"
+        Me.ImportExcelFileToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.ImportExcelFileToolStripMenuItem.Text = "Import Excel File"
         '
         'PrintToolStripMenuItem
         '

@@ -4,6 +4,7 @@ Module device_mod
     ''' </summary>
     Public dataArray(2048) As Byte
     Public avrEepDataString As String
+    Public flashDataString As String
     Public dataArraySize As UInteger
 
     ''' <summary>
