@@ -28,7 +28,7 @@ End Class
 Module DrawIgnMap_mod
     Public Const CellPitch As Integer = 53
     Public Const CellWidth As Integer = 51
-    Public ReadOnly MapLineFont As New Font("Microsoft Sans Serif", 7.0!)
+    Public ReadOnly MapLineFont As New Font("Microsoft Sans Serif", 6.75!)
 
     ''' <summary>
     ''' Builds a line of count cells of kind "rpm", "angle", "pv" or "tps" in parent at x, y. Cells
@@ -43,9 +43,18 @@ Module DrawIgnMap_mod
         For i = 1 To 24
             Dim box As New NumericUpDown
             box.Font = MapLineFont
-            box.TextAlign = HorizontalAlignment.Center
+            box.TextAlign = HorizontalAlignment.Left
             box.Name = kind
             box.Tag = parent
+            If i <= count Then
+                If kind = "tps" Then
+                    box.SetBounds(x, y + (count - i) * 18, 47, 18)
+                Else
+                    box.SetBounds(x + (i - 1) * CellPitch, y, CellWidth, 18)
+                End If
+                parent.Controls.Add(box)
+                box.BringToFront()
+            End If
             Select Case kind
                 Case "rpm"
                     box.Maximum = 20000
@@ -62,14 +71,6 @@ Module DrawIgnMap_mod
                     box.Maximum = 100
                     box.Value = Math.Min(100, (i - 1) * 100 \ Math.Max(1, count - 1))
             End Select
-            If i <= count Then
-                If kind = "tps" Then
-                    box.SetBounds(x, y + (count - i) * 18, CellWidth - 6, 18)
-                Else
-                    box.SetBounds(x + (i - 1) * CellPitch, y, CellWidth, 18)
-                End If
-                parent.Controls.Add(box)
-            End If
             AddHandler box.ValueChanged, AddressOf CellValueChanged
             cells(i) = box
         Next
@@ -95,6 +96,7 @@ Module DrawIgnMap_mod
                 label.Location = New Point(x, y + count * 18 + 2)
         End Select
         parent.Controls.Add(label)
+        label.BringToFront()
         line.txt(1) = label
         Return line
     End Function
