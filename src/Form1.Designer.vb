@@ -509,6 +509,7 @@ Partial Class Form1
         'FileToolStripMenuItem
         '
         Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.SaveToolStripMenuItem1, Me.ToolStripSeparator1, Me.ExportExcelFileToolStripMenuItem, Me.ImportExcelFileToolStripMenuItem, Me.PrintToolStripMenuItem})
+        Me.FileToolStripMenuItem.Enabled = False
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, NrOfControls)
         Me.FileToolStripMenuItem.Text = "File"
