@@ -38,13 +38,25 @@ Public Module D2XX_mod
     Private opened As Boolean
 
     Sub New()
+        ResetUnit()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the bench back as it starts: cable attached, unit powered and erased, at rest.
+    ''' </summary>
+    Public Sub ResetUnit()
         For i = 0 To UnitEeprom.Length - 1
             UnitEeprom(i) = &HFF
         Next
+        Array.Clear(UnitLiveData, 0, UnitLiveData.Length)
         UnitLiveData(6) = 1
         UnitLiveData(7) = 1
         UnitLiveData(15) = &HF4 ' 500 mV, throttle closed
         UnitLiveData(16) = &H1
+        UnitDeviceCode = DEVICE_CODE
+        CableAttached = True
+        UnitPowered = True
+        UnitCommands.Clear()
     End Sub
 
     Public Function FT_Open(index As Integer, ByRef handle As Integer) As FT_STATUS

@@ -38,15 +38,7 @@ Module Ui
     End Sub
 
     Sub ResetBench()
-        For i = 0 To UnitEeprom.Length - 1
-            UnitEeprom(i) = &HFF
-        Next
-        UnitLiveData(15) = &HF4
-        UnitLiveData(16) = &H1
-        UnitDeviceCode = DEVICE_CODE
-        CableAttached = True
-        UnitPowered = True
-        UnitCommands.Clear()
+        ResetUnit()
         ftConnectStatus = 0
         avrConnectStatus = 0
         comErr = 0
