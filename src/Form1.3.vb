@@ -433,11 +433,13 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub printExecute()
 
-        ' These repaints let the newly selected tab draw before CaptureScreen copies the screen.
+        ' The newly selected tab and the area the closed dialog covered paint only when the
+        ' pending paint messages run, so they are let run before CaptureScreen copies the screen.
         Me.Refresh()
         Me.Refresh()
         Me.Refresh()
         Me.Refresh()
+        Application.DoEvents()
 
         ' The capture is taken before the print dialog opens, so the dialog does not appear in the
         ' image. It is taken even when the user then cancels.
