@@ -58,6 +58,7 @@ Module DrawIgnMap_mod
             Select Case kind
                 Case "rpm"
                     box.Maximum = 20000
+                    box.Minimum = 500
                     box.Increment = 100
                     box.Value = 500 + i * 500
                 Case "angle"

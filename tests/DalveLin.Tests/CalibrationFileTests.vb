@@ -81,7 +81,7 @@ Public Class CalibrationFileTests
                 f.Ign1Rpm.Rpm(5).Value = f.Ign1Rpm.Rpm(4).Value
                 Assert.Equal({"Check RPM points in ignition map #1!"}, Refused(f))
                 f.Ign1Rpm.Rpm(5).Value = 3000
-                f.Ign2Rpm.Rpm(20).Value = 100
+                f.Ign2Rpm.Rpm(20).Value = 600
                 Assert.Equal({"Check RPM points in ignition map #2!"}, Refused(f))
                 f.NrIgnPointsMap2.Value = 19
                 Dim path = TempFile(".zee")

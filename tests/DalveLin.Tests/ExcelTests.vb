@@ -51,7 +51,7 @@ Public Class ExcelTests
                 f.LabelDescription.Text = "WORKBOOK"
                 Assert.Equal({"Save .xlsx File"}, Export(f, path))
                 f.Ign2Tps.Tps(4).Value = 80
-                f.Ign1Rpm.Rpm(23).Value = 100
+                f.Ign1Rpm.Rpm(23).Value = 600
                 f.NrIgnPointsMap2.Value = 20
                 f.StaticAngle.Value = 7
                 f.Advance.Value = 1

@@ -128,6 +128,9 @@ Public Class MapEditingTests
                 Assert.Equal(30.0, f.Chart1.Series(2).Points(5).YValues(0))
                 f.Ign2Rpm.Rpm(1).Value = 800
                 Assert.Equal(300.0, f.Chart2.ChartAreas(0).AxisX.Minimum)
+                f.Ign2Rpm.Rpm(1).Text = "400"
+                Assert.Equal(500D, f.Ign2Rpm.Rpm(1).Value)
+                Assert.Equal(0.0, f.Chart2.ChartAreas(0).AxisX.Minimum)
                 f.Ign1Tps.Tps(2).Value = 30
                 Assert.Equal("TPS 30%", f.Chart1.Series(1).Name)
                 f.Pj2PwTps2.Pv(3).Value = 66
