@@ -469,9 +469,8 @@ comerror:
             LabelRead.Text = "error"
         End If
 
-        ' Runs on both paths, so after an error the controls receive whatever the first read
-        ' returned.
-        ShowCalibration(strData)
+        ' Only a verified read reaches the controls; after an error they keep what they held.
+        If comErr = 0 Then ShowCalibration(strData)
 
         EnableAllFunctions(True)
 
@@ -489,11 +488,10 @@ endsub:
         Dim ftTemp As FT_STATUS
         Dim txt As String
 
-        ' A failed connect or a lost link returns early, so the status boxes keep their old state
-        ' until a later tick reaches end_tmr.
+        ' A failed connect or a lost link goes straight to end_tmr, so the status boxes show it.
         If ftConnectStatus = 0 Then
             AVR_FT_Connect()
-            If comErr = 1 Then Exit Sub
+            If comErr = 1 Then GoTo end_tmr
             Call AVR_SetRTS(0)
         Else
             ftTemp = FT_GetStatus(ftHandle, rxSize, txSize, bW)
@@ -502,17 +500,17 @@ endsub:
             If Not ftTemp = 0 Then
                 ftConnectStatus = 0
                 avrConnectStatus = 0
-                Exit Sub
+                GoTo end_tmr
             End If
         End If
 
-        ' With CTS low, avrConnectStatus drops to 0, a single zero byte is sent and the tick ends.
-        ' Once a unit is identified, later ticks stop here and do not query it again.
+        ' With CTS low, avrConnectStatus drops to 0, a single zero byte is sent and the status boxes
+        ' show it. Once a unit is identified, later ticks stop here and do not query it again.
         If AVR_GetCTS() = 0 Then
             avrConnectStatus = 0
             txt = Chr(0)
             FT_Write(ftHandle, txt, 1, bW)
-            Exit Sub
+            GoTo end_tmr
         Else
             If avrConnectStatus = 1 Then Exit Sub
         End If

@@ -109,7 +109,7 @@ Restart:
         If str = 1 Then LabelPvErr.Text = "PV Error 1"
         If str = 2 Then LabelPvErr.Text = "PV Error 2"
 
-        If ExitButton = 1 Then GoTo ErrorCOM
+        If ExitButton = 1 Then GoTo CloseMonitor
         ' The timer is re-armed only after a complete pass with no link error.
         Timer1.Enabled = True
         Exit Sub
@@ -123,6 +123,7 @@ ErrorCOM:
             GoTo Restart
         End If
 
+CloseMonitor:
         Timer1.Enabled = False
         Form1.Enabled = True
         Form1.Timer1.Enabled = True

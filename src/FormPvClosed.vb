@@ -23,7 +23,7 @@ Public Class FormPvClosed
         ClosePosition.Value = Form1.PvClose.Value       'Ustawienie wartości w polu ClosePosition
         TestPvClose(ClosePosition.Value)                'Aktulaizacja PvClose do nowej wartości
 
-        AVR_SendCommand(1)                              'Ustawienie Flagi PVCloseActiv w AVR        
+        If Not IsDisposed Then AVR_SendCommand(1)    'Ustawienie Flagi PVCloseActiv w AVR        
 
 
         ButtonOk.Enabled = True 'Odblokowanie przycisku OK

@@ -23,7 +23,7 @@ Public Class FormPvOpen
 
         OpenPosition.Value = Form1.PvOpen.Value                                     'Przepisanie wartości na form2
         TestPvopen(OpenPosition.Value)                                              'Aktulaizacja PvOpen do nowej wartości
-        AVR_SendCommand(2)                                                          'Ustawienie flagi PvOpenActiv     
+        If Not IsDisposed Then AVR_SendCommand(2)    'Ustawienie flagi PvOpenActiv     
 
 
         ButtonOk.Enabled = True

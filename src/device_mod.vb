@@ -655,8 +655,7 @@ Module device_mod
             str += ConvertDecToStr(Form1.Deviation.Value)
             ' This writes byte 640, the same slot ShowCalibration reads into PvTestEnable.
             str += ConvertDecToStr(Form1.PvTestEnable.Checked And 1)
-            ' Only the low bit of the stored PV invert byte is written back.
-            str += ConvertDecToStr(PvInvert And 1)
+            str += ConvertDecToStr(PvInvert)
             str += ConvertDecToStr(Form1.NrPvPoints1.Value)
             str += ConvertDecToStr(Form1.NrPvPoints2.Value)
 

@@ -41,6 +41,15 @@ Public Class StartTests
                 avrConnectStatus = 0
                 Raise(f, "Timer1_Tick")
                 Assert.True(f.LabelReadProtected.Visible)
+
+                UnitPowered = False
+                Raise(f, "Timer1_Tick")
+                Assert.Equal("not connected", f.TextBoxAVRconnect.Text)
+                Assert.False(f.ButtonRead.Enabled)
+                CableAttached = False
+                Raise(f, "Timer1_Tick")
+                Assert.Equal("not connected", f.TextBoxFTconnect.Text)
+                Assert.False(f.FileToolStripMenuItem.Enabled)
             End Sub)
         Run(Sub(f)
                 Assert.Equal("not connected", f.TextBoxFTconnect.Text)

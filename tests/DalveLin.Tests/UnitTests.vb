@@ -26,6 +26,13 @@ Public Class UnitTests
                 CalibrationFileTests.Fill(f, 2)
                 Assert.Empty(Read(f))
                 CalibrationFileTests.AssertFilled(f, 1)
+
+                ' The second pass differs from the first, so the maps keep what they held.
+                CalibrationFileTests.Fill(f, 2)
+                AddHandler f.LabelRead.TextChanged, Sub() If f.LabelRead.Text = "verifying" Then UnitEeprom(0) = 0
+                Assert.Empty(Read(f))
+                Assert.Equal("error", f.LabelRead.Text)
+                Assert.Equal(32D, f.Ign2AngleTps5.Angle(1).Value)
             End Sub)
     End Sub
 
