@@ -202,7 +202,7 @@ Module createExcelFile_mod
                         DrawVariable(7, 2, "0", Form1.DelayComp.Value, " [us] Delay Compensation")
                         ' Written as a real Boolean cell, so the import can read it back with
                         ' CBool.
-                        DrawBollean(5, 8, Form1.MapSwitch.Checked, " Ignition Map Switch")
+                        DrawBoolean(5, 8, Form1.MapSwitch.Checked, " Ignition Map Switch")
                         DrawVariable(6, 8, "0", Form1.SelectedIgnitionMap.Value, " Select Ignition Map")
                         DrawVariable(7, 8, "0", Form1.RevLimit1.Value, " [rpm] Rev Limit")
 
@@ -236,7 +236,7 @@ Module createExcelFile_mod
     ''' Writes a Boolean into a centred, bordered, pale-yellow cell and its label into the cell to
     ''' the right. Positions are Byte, so row and column must stay within 1–255.
     ''' </summary>
-    Private Sub DrawBollean(verticalPos As Byte, horizontalPos As Byte, variable As Boolean, text As String)
+    Private Sub DrawBoolean(verticalPos As Byte, horizontalPos As Byte, variable As Boolean, text As String)
         workSheet.Cells(verticalPos, horizontalPos).Style.HorizontalAlignment = Style.ExcelHorizontalAlignment.Center
         workSheet.Cells(verticalPos, horizontalPos).Style.Border.BorderAround(Style.ExcelBorderStyle.Thin)
         workSheet.Cells(verticalPos, horizontalPos).Style.Fill.PatternType = Style.ExcelFillStyle.Solid
@@ -248,7 +248,7 @@ Module createExcelFile_mod
     End Sub
 
     ''' <summary>
-    ''' Same layout as DrawBollean, with a number format applied to the value cell, which keeps the
+    ''' Same layout as DrawBoolean, with a number format applied to the value cell, which keeps the
     ''' caller's NumericUpDown Decimal value as it is.
     ''' </summary>
     Private Sub DrawVariable(verticalPos As Byte, horizontalPos As Byte, numberFormat As String, variable As Decimal, text As String)
@@ -450,12 +450,12 @@ Module createExcelFile_mod
     ''' Form1's controls. It reads each sheet by name and each value from a fixed cell.
     ''' </summary>
     Public Sub importExcelFile()
-        Dim objReader As New OpenFileDialog()
+        Dim openFileDialog1 As New OpenFileDialog()
 
-        objReader.Filter = "Excel File (*.xlsx)|*.xlsx"
-        objReader.FilterIndex = 1
+        openFileDialog1.Filter = "Excel File (*.xlsx)|*.xlsx"
+        openFileDialog1.FilterIndex = 1
 
-        If objReader.ShowDialog() = DialogResult.OK Then
+        If openFileDialog1.ShowDialog() = DialogResult.OK Then
 
             Try
 
@@ -463,7 +463,7 @@ Module createExcelFile_mod
                 ' in-memory package.
                 Using xPackage As New ExcelPackage()
 
-                    Using fs = File.OpenRead(objReader.FileName)
+                    Using fs = File.OpenRead(openFileDialog1.FileName)
                         xPackage.Load(fs)
                     End Using
 
@@ -502,7 +502,7 @@ Module createExcelFile_mod
 
                     workSheet = xPackage.Workbook.Worksheets("Misc")
 
-                    ' Misc values come from the exact cells DrawVariable and DrawBollean wrote:
+                    ' Misc values come from the exact cells DrawVariable and DrawBoolean wrote:
                     ' B5–B7, H5–H7, B22 and B23.
                     Form1.StaticAngle.Value = CDec(workSheet.Cells("B5").Value)
                     Form1.Advance.Value = CDec(workSheet.Cells("B6").Value)

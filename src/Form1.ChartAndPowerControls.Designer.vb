@@ -1,7 +1,7 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents CopyMap2ToMap2 As Button
+    Friend WithEvents CopyMap2ToMap1 As Button
     Friend WithEvents CopyUpMap2_1to2 As Button
     Friend WithEvents CopyUpMap2_2to3 As Button
     Friend WithEvents CopyUpMap2_3to4 As Button

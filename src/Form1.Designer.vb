@@ -29,11 +29,11 @@ Partial Class Form1
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
-        Me.TextBoxFTconnect = New System.Windows.Forms.Label()
+        Me.LabelFTconnect = New System.Windows.Forms.Label()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.TextBoxAVRconnect = New System.Windows.Forms.Label()
+        Me.LabelAVRconnect = New System.Windows.Forms.Label()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
-        Me.TextBoxSoftwareVer = New System.Windows.Forms.Label()
+        Me.LabelSoftwareVer = New System.Windows.Forms.Label()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.ButtonProgram = New System.Windows.Forms.Button()
         Me.LabelProgram = New System.Windows.Forms.Label()
@@ -285,7 +285,7 @@ Partial Class Form1
         Me.ButtonIgn2Minus = New System.Windows.Forms.Button()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.ButtonIgn2Plus = New System.Windows.Forms.Button()
-        Me.CopyMap2ToMap2 = New System.Windows.Forms.Button()
+        Me.CopyMap2ToMap1 = New System.Windows.Forms.Button()
         Me.Label139 = New System.Windows.Forms.Label()
         Me.NrIgnPointsMap2 = New System.Windows.Forms.NumericUpDown()
         Me.PowerJet = New System.Windows.Forms.TabPage()
@@ -628,20 +628,20 @@ Partial Class Form1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         '
-        'TextBoxFTconnect
+        'LabelFTconnect
         '
-        Me.TextBoxFTconnect.BackColor = System.Drawing.Color.Salmon
-        Me.TextBoxFTconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TextBoxFTconnect.Location = New System.Drawing.Point(14, NrOfControls)
-        Me.TextBoxFTconnect.Name = "TextBoxFTconnect"
-        Me.TextBoxFTconnect.Size = New System.Drawing.Size(100, NrOfControls)
-        Me.TextBoxFTconnect.TabIndex = 21
-        Me.TextBoxFTconnect.Text = "not connected"
-        Me.TextBoxFTconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelFTconnect.BackColor = System.Drawing.Color.Salmon
+        Me.LabelFTconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.LabelFTconnect.Location = New System.Drawing.Point(14, NrOfControls)
+        Me.LabelFTconnect.Name = "LabelFTconnect"
+        Me.LabelFTconnect.Size = New System.Drawing.Size(100, NrOfControls)
+        Me.LabelFTconnect.TabIndex = 21
+        Me.LabelFTconnect.Text = "not connected"
+        Me.LabelFTconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.TextBoxFTconnect)
+        Me.GroupBox2.Controls.Add(Me.LabelFTconnect)
         Me.GroupBox2.ForeColor = System.Drawing.SystemColors.WindowText
         Me.GroupBox2.Location = New System.Drawing.Point(412, 29)
         Me.GroupBox2.Name = "GroupBox2"
@@ -650,20 +650,20 @@ Partial Class Form1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Programmer"
         '
-        'TextBoxAVRconnect
+        'LabelAVRconnect
         '
-        Me.TextBoxAVRconnect.BackColor = System.Drawing.Color.Salmon
-        Me.TextBoxAVRconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TextBoxAVRconnect.Location = New System.Drawing.Point(14, NrOfControls)
-        Me.TextBoxAVRconnect.Name = "TextBoxAVRconnect"
-        Me.TextBoxAVRconnect.Size = New System.Drawing.Size(100, NrOfControls)
-        Me.TextBoxAVRconnect.TabIndex = 21
-        Me.TextBoxAVRconnect.Text = "not connected"
-        Me.TextBoxAVRconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelAVRconnect.BackColor = System.Drawing.Color.Salmon
+        Me.LabelAVRconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.LabelAVRconnect.Location = New System.Drawing.Point(14, NrOfControls)
+        Me.LabelAVRconnect.Name = "LabelAVRconnect"
+        Me.LabelAVRconnect.Size = New System.Drawing.Size(100, NrOfControls)
+        Me.LabelAVRconnect.TabIndex = 21
+        Me.LabelAVRconnect.Text = "not connected"
+        Me.LabelAVRconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GroupBox3
         '
-        Me.GroupBox3.Controls.Add(Me.TextBoxAVRconnect)
+        Me.GroupBox3.Controls.Add(Me.LabelAVRconnect)
         Me.GroupBox3.ForeColor = System.Drawing.SystemColors.WindowText
         Me.GroupBox3.Location = New System.Drawing.Point(546, 29)
         Me.GroupBox3.Name = "GroupBox3"
@@ -672,19 +672,19 @@ Partial Class Form1
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Product"
         '
-        'TextBoxSoftwareVer
+        'LabelSoftwareVer
         '
-        Me.TextBoxSoftwareVer.BackColor = System.Drawing.Color.Gainsboro
-        Me.TextBoxSoftwareVer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TextBoxSoftwareVer.Location = New System.Drawing.Point(14, NrOfControls)
-        Me.TextBoxSoftwareVer.Name = "TextBoxSoftwareVer"
-        Me.TextBoxSoftwareVer.Size = New System.Drawing.Size(100, NrOfControls)
-        Me.TextBoxSoftwareVer.TabIndex = 21
-        Me.TextBoxSoftwareVer.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelSoftwareVer.BackColor = System.Drawing.Color.Gainsboro
+        Me.LabelSoftwareVer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.LabelSoftwareVer.Location = New System.Drawing.Point(14, NrOfControls)
+        Me.LabelSoftwareVer.Name = "LabelSoftwareVer"
+        Me.LabelSoftwareVer.Size = New System.Drawing.Size(100, NrOfControls)
+        Me.LabelSoftwareVer.TabIndex = 21
+        Me.LabelSoftwareVer.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.TextBoxSoftwareVer)
+        Me.GroupBox4.Controls.Add(Me.LabelSoftwareVer)
         Me.GroupBox4.ForeColor = System.Drawing.SystemColors.WindowText
         Me.GroupBox4.Location = New System.Drawing.Point(680, 29)
         Me.GroupBox4.Name = "GroupBox4"

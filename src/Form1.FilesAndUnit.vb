@@ -165,9 +165,9 @@ Partial Public Class Form1
             MsgBox("Check RPM points in ignition map #2!", vbOKOnly, "Error!")
         Else
             ' The file is plain text: the device type, a semicolon, the text of
-            ' TextBoxSoftwareVer, a colon, then the string from CollectCalibration.
+            ' LabelSoftwareVer, a colon, then the string from CollectCalibration.
             ' OpenToolStripMenuItem_Click splits it on those same two delimiters.
-            Dim strData As String = "PDCI-15VT;" & TextBoxSoftwareVer.Text & ":"
+            Dim strData As String = "PDCI-15VT;" & LabelSoftwareVer.Text & ":"
             strData = strData & CollectCalibration()
             If strData = Nothing Then
                 MsgBox("Nothing to save!", vbOKOnly, "Error!")
@@ -206,7 +206,7 @@ Partial Public Class Form1
     Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         Dim strData As String = ""
         Dim ptr As UInteger
-        Dim myTest As String
+        Dim deviceType As String
 
         ' Cleared at once, so it is empty even when the dialog is cancelled or the file is
         ' rejected.
@@ -247,9 +247,9 @@ Partial Public Class Form1
             ptr = CType(ptr + 1, UInteger)
         Loop
 
-        myTest = strData.Substring(0, ptr)
+        deviceType = strData.Substring(0, ptr)
 
-        If Not myTest = "PDCI-15VT" Then
+        If Not deviceType = "PDCI-15VT" Then
             MsgBox("Incompatible data!", vbOKOnly, "Error!")
             Exit Sub
         End If
@@ -544,21 +544,21 @@ endsub:
 end_tmr:
         If ftConnectStatus = 0 Then
             FileToolStripMenuItem.Enabled = False
-            TextBoxFTconnect.BackColor = Color.Salmon
-            TextBoxFTconnect.Text = "not connected"
+            LabelFTconnect.BackColor = Color.Salmon
+            LabelFTconnect.Text = "not connected"
         End If
 
         If ftConnectStatus = 1 Then
             FileToolStripMenuItem.Enabled = True
-            TextBoxFTconnect.BackColor = Color.LightGreen
-            TextBoxFTconnect.Text = "connected"
+            LabelFTconnect.BackColor = Color.LightGreen
+            LabelFTconnect.Text = "connected"
         End If
 
         If avrConnectStatus = 0 Then
-            TextBoxAVRconnect.BackColor = Color.Salmon
-            TextBoxAVRconnect.Text = "not connected"
-            TextBoxSoftwareVer.BackColor = Color.Gainsboro
-            TextBoxSoftwareVer.Text = ""
+            LabelAVRconnect.BackColor = Color.Salmon
+            LabelAVRconnect.Text = "not connected"
+            LabelSoftwareVer.BackColor = Color.Gainsboro
+            LabelSoftwareVer.Text = ""
             ButtonRead.Enabled = False
             ButtonProgram.Enabled = False
             AvrDeviceVerTxt = ""
@@ -572,26 +572,26 @@ end_tmr:
         End If
 
         If avrConnectStatus = 1 Then
-            TextBoxAVRconnect.BackColor = Color.SkyBlue
+            LabelAVRconnect.BackColor = Color.SkyBlue
 
             ' Only a unit reporting PDCI-15VT gets read, program and read-protection access.
             ' Calibration files require the same type.
             If AvrDeviceVerTxt = "PDCI-15VT" Then
-                TextBoxAVRconnect.Text = AvrDeviceVerTxt
+                LabelAVRconnect.Text = AvrDeviceVerTxt
                 ButtonRead.Enabled = True
                 ButtonProgram.Enabled = True
                 ReadProtectionToolStripMenuItem.Enabled = True
             End If
 
             If Not AvrDeviceVerTxt = "PDCI-15VT" Then
-                TextBoxAVRconnect.Text = "not supported"
+                LabelAVRconnect.Text = "not supported"
                 ButtonRead.Enabled = False
                 ButtonProgram.Enabled = False
                 ReadProtectionToolStripMenuItem.Enabled = False
             End If
 
-            TextBoxSoftwareVer.BackColor = Color.SkyBlue
-            TextBoxSoftwareVer.Text = AvrSoftwareVer
+            LabelSoftwareVer.BackColor = Color.SkyBlue
+            LabelSoftwareVer.Text = AvrSoftwareVer
         End If
     End Sub
 

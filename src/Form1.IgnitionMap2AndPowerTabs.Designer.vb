@@ -261,13 +261,13 @@ Partial Class Form1
         ButtonIgn2Plus.TabIndex = 619
         ButtonIgn2Plus.UseVisualStyleBackColor = True
         '
-        'CopyMap2ToMap2
+        'CopyMap2ToMap1
         '
-        CopyMap2ToMap2.Location = New System.Drawing.Point(258, 24)
-        CopyMap2ToMap2.Name = "CopyMap2ToMap2"
-        CopyMap2ToMap2.Size = New System.Drawing.Size(NrOfControls, NrOfControls)
-        CopyMap2ToMap2.TabIndex = 187
-        CopyMap2ToMap2.UseVisualStyleBackColor = True
+        CopyMap2ToMap1.Location = New System.Drawing.Point(258, 24)
+        CopyMap2ToMap1.Name = "CopyMap2ToMap1"
+        CopyMap2ToMap1.Size = New System.Drawing.Size(NrOfControls, NrOfControls)
+        CopyMap2ToMap1.TabIndex = 187
+        CopyMap2ToMap1.UseVisualStyleBackColor = True
         '
         'Label139
         '

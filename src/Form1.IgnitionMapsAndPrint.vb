@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' Keeps the number of usable speed points in map 1 equal to the spinner value: it disables
     ''' every column above the value, enables every column up to it, then redraws the chart.
     ''' </summary>
-    Private Sub NrIgnPoints1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NrIgnPointsMap1.ValueChanged
+    Private Sub NrIgnPointsMap1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NrIgnPointsMap1.ValueChanged
         Dim SmallerIndex As Integer
         Dim ControlIndex As Integer
         Dim maximumIndex As Integer = 21
@@ -199,10 +199,10 @@ Partial Public Class Form1
     ''' Calls the same routines in the other direction, with the map 2 objects first and the map 1
     ''' objects second, and copies the map 2 point count into map 1.
     ''' </summary>
-    Private Sub CopyMap2ToMap2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyMap2ToMap2.Click
+    Private Sub CopyMap2ToMap1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyMap2ToMap1.Click
         RpmLineCopy(Ign2Rpm, Ign1Rpm, NrOfControls)
 
-        ' As above, a changed value raises NrIgnPoints1_ValueChanged. That handler acts only when
+        ' As above, a changed value raises NrIgnPointsMap1_ValueChanged. That handler acts only when
         ' FormLoadInit is nonzero.
         NrIgnPointsMap1.Value = NrIgnPointsMap2.Value
 
@@ -232,19 +232,19 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Wired to the upward button despite its name: it passes the lower row first and the next
-    ''' higher row second, for example 1 then 2.
+    ''' The upward buttons pass the lower row first and the next higher row second, for example 1
+    ''' then 2.
     ''' </summary>
-    Private Sub CopyDownMap1_1to2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_1to2.Click
+    Private Sub CopyUpMap1_1to2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_1to2.Click
         AngleLineCopy(Ign1AngleTps1, Ign1AngleTps2, NrOfControls)
     End Sub
-    Private Sub CopyDownMap1_2to3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_2to3.Click
+    Private Sub CopyUpMap1_2to3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_2to3.Click
         AngleLineCopy(Ign1AngleTps2, Ign1AngleTps3, NrOfControls)
     End Sub
-    Private Sub CopyDownMap1_3to4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_3to4.Click
+    Private Sub CopyUpMap1_3to4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_3to4.Click
         AngleLineCopy(Ign1AngleTps3, Ign1AngleTps4, NrOfControls)
     End Sub
-    Private Sub CopyDownMap1_4to5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_4to5.Click
+    Private Sub CopyUpMap1_4to5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_4to5.Click
         AngleLineCopy(Ign1AngleTps4, Ign1AngleTps5, NrOfControls)
     End Sub
 
@@ -252,29 +252,29 @@ Partial Public Class Form1
     ''' Map 2 versions of the row copies, with the same argument order: the downward buttons pass
     ''' the higher row first.
     ''' </summary>
-    Private Sub CopyDownMap2_5to4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_5to4.Click
+    Private Sub CopyDownMap2_5to4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_5to4.Click
         AngleLineCopy(Ign2AngleTps5, Ign2AngleTps4, NrOfControls)
     End Sub
-    Private Sub CopyDownMap2_4to3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_4to3.Click
+    Private Sub CopyDownMap2_4to3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_4to3.Click
         AngleLineCopy(Ign2AngleTps4, Ign2AngleTps3, NrOfControls)
     End Sub
-    Private Sub CopyDownMap2_3to2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_3to2.Click
+    Private Sub CopyDownMap2_3to2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_3to2.Click
         AngleLineCopy(Ign2AngleTps3, Ign2AngleTps2, NrOfControls)
     End Sub
-    Private Sub CopyDownMap2_2to1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_2to1.Click
+    Private Sub CopyDownMap2_2to1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_2to1.Click
         AngleLineCopy(Ign2AngleTps2, Ign2AngleTps1, NrOfControls)
     End Sub
 
     ''' <summary>
     ''' Upward copies for map 2: the lower row is passed first.
     ''' </summary>
-    Private Sub CopyDownMap2_4to5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_4to5.Click
+    Private Sub CopyUpMap2_4to5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_4to5.Click
         AngleLineCopy(Ign2AngleTps4, Ign2AngleTps5, NrOfControls)
     End Sub
-    Private Sub CopyDownMap2_3to4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_3to4.Click
+    Private Sub CopyUpMap2_3to4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_3to4.Click
         AngleLineCopy(Ign2AngleTps3, Ign2AngleTps4, NrOfControls)
     End Sub
-    Private Sub CopyDownMap2_2to3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_2to3.Click
+    Private Sub CopyUpMap2_2to3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_2to3.Click
         AngleLineCopy(Ign2AngleTps2, Ign2AngleTps3, NrOfControls)
     End Sub
     Private Sub CopyUpMap2_1to2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_1to2.Click
@@ -321,7 +321,7 @@ Partial Public Class Form1
     ''' The same decrement as for map 1, with 0 as the third argument, applied to the five map 2
     ''' rows.
     ''' </summary>
-    Private Sub ButtonIgn2Minus_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonIgn2Minus.Click
+    Private Sub ButtonIgn2Minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonIgn2Minus.Click
 
         AngleLineDec(Ign2AngleTps5, NrOfControls, 0)
         AngleLineDec(Ign2AngleTps4, NrOfControls, 0)

@@ -1186,7 +1186,7 @@ Partial Class Form1
         Me.GroupBoxIgnMap2.Controls.Add(Me.ButtonIgn2Minus)
         Me.GroupBoxIgnMap2.Controls.Add(Me.Label35)
         Me.GroupBoxIgnMap2.Controls.Add(Me.ButtonIgn2Plus)
-        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyMap2ToMap2)
+        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyMap2ToMap1)
         Me.GroupBoxIgnMap2.Controls.Add(Me.Label139)
         Me.GroupBoxIgnMap2.Controls.Add(Me.NrIgnPointsMap2)
         Me.GroupBoxIgnMap2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))

@@ -236,11 +236,7 @@ Partial Public Class Form1
             Chart2.Series.Item(3).Enabled = False
         End If
     End Sub
-    ''' <summary>
-    ''' This handler is wired to CheckBoxIgn2_G5 by its Handles clause, so the method's name plays
-    ''' no part in which checkbox triggers it.
-    ''' </summary>
-    Private Sub CheckBox6Ign2_G5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxIgn2_G5.CheckedChanged
+    Private Sub CheckBoxIgn2_G5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxIgn2_G5.CheckedChanged
         If IgnChartInitialized = 0 Then
             Exit Sub
         End If

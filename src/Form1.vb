@@ -135,15 +135,11 @@ Partial Public Class Form1
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is a Label despite its TextBox name, so it only displays text and offers the user no
-    ''' text entry. The same holds for TextBoxAVRconnect and TextBoxSoftwareVer.
-    ''' </summary>
-    Friend WithEvents TextBoxFTconnect As System.Windows.Forms.Label
+    Friend WithEvents LabelFTconnect As System.Windows.Forms.Label
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents TextBoxAVRconnect As System.Windows.Forms.Label
+    Friend WithEvents LabelAVRconnect As System.Windows.Forms.Label
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents TextBoxSoftwareVer As System.Windows.Forms.Label
+    Friend WithEvents LabelSoftwareVer As System.Windows.Forms.Label
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents ButtonProgram As System.Windows.Forms.Button
     Friend WithEvents LabelProgram As System.Windows.Forms.Label

@@ -39,7 +39,7 @@ Public Class MapEditingTests
 
                 f.Ign2AngleTps4.Angle(1).Value = 44
                 f.TabControl.SelectedTab = f.TabIgnMap2
-                f.CopyMap2ToMap2.PerformClick()
+                f.CopyMap2ToMap1.PerformClick()
                 Assert.Equal(44D, f.Ign1AngleTps4.Angle(1).Value)
                 f.TabControl.SelectedTab = f.TabIgnMap1
 

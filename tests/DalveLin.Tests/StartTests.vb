@@ -17,9 +17,9 @@ Public Class StartTests
     <Fact>
     Sub LinkPollingShowsCableUnitAndFirmware()
         Run(Sub(f)
-                Assert.Equal("connected", f.TextBoxFTconnect.Text)
-                Assert.Equal("PDCI-15VT", f.TextBoxAVRconnect.Text)
-                Assert.Equal("v1.05", f.TextBoxSoftwareVer.Text)
+                Assert.Equal("connected", f.LabelFTconnect.Text)
+                Assert.Equal("PDCI-15VT", f.LabelAVRconnect.Text)
+                Assert.Equal("v1.05", f.LabelSoftwareVer.Text)
                 Assert.True(f.FileToolStripMenuItem.Enabled)
                 Assert.True(f.ButtonRead.Enabled)
                 Assert.False(f.LabelReadProtected.Visible)
@@ -32,7 +32,7 @@ Public Class StartTests
                 UnitDeviceCode = &H100
                 avrConnectStatus = 0
                 Raise(f, "Timer1_Tick")
-                Assert.Equal("not supported", f.TextBoxAVRconnect.Text)
+                Assert.Equal("not supported", f.LabelAVRconnect.Text)
                 Assert.False(f.ButtonRead.Enabled)
                 Assert.False(f.ButtonProgram.Enabled)
 
@@ -44,15 +44,15 @@ Public Class StartTests
 
                 UnitPowered = False
                 Raise(f, "Timer1_Tick")
-                Assert.Equal("not connected", f.TextBoxAVRconnect.Text)
+                Assert.Equal("not connected", f.LabelAVRconnect.Text)
                 Assert.False(f.ButtonRead.Enabled)
                 CableAttached = False
                 Raise(f, "Timer1_Tick")
-                Assert.Equal("not connected", f.TextBoxFTconnect.Text)
+                Assert.Equal("not connected", f.LabelFTconnect.Text)
                 Assert.False(f.FileToolStripMenuItem.Enabled)
             End Sub)
         Run(Sub(f)
-                Assert.Equal("not connected", f.TextBoxFTconnect.Text)
+                Assert.Equal("not connected", f.LabelFTconnect.Text)
                 Assert.False(f.FileToolStripMenuItem.Enabled)
             End Sub, Sub() CableAttached = False)
     End Sub
