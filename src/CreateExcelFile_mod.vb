@@ -98,7 +98,7 @@ Module createExcelFile_mod
 
                         ' Lays out the grid with headers in row 3 from column C. RPM goes in row 4
                         ' (C4:Z4), angles in rows 5–12 and TPS values in column B.
-                        DrawIgnTable(3, 3, nrIgnMapPositions, "deg")
+                        DrawIgnTable(IgnMapVerticalPos, IgnMapHorizontalPos, nrIgnMapPositions, "deg")
 
                         ' Writes the 24 RPM breakpoints into row 4, columns C to Z (column = i +
                         ' 2).
@@ -139,7 +139,7 @@ Module createExcelFile_mod
                         workSheet.Cells("U1").Value = "Description: "
                         workSheet.Cells("V1").Formula = "'Misc'!K1"
 
-                        DrawIgnTable(3, 3, nrIgnMapPositions, "deg")
+                        DrawIgnTable(IgnMapVerticalPos, IgnMapHorizontalPos, nrIgnMapPositions, "deg")
 
                         ' On map #2 only, B5:B12 is filled white over the yellow that DrawIgnTable
                         ' applied.

@@ -37,9 +37,9 @@ Partial Public Class Form1
         Ign1AngleTps1 = CreateMapLine("angle", GroupBoxIgnMap1, xpos, ypos + 90 + 2, NrOfControls)
         ' The TPS column is placed 48 px left of the grid, starts level with the first angle row
         ' and gets five entries, one per angle row.
-        Ign1Tps = CreateMapLine("tps", GroupBoxIgnMap1, xpos - 48, ypos + (18 + 2), 5)
+        Ign1Tps = CreateMapLine("tps", GroupBoxIgnMap1, xpos - 48, ypos + (18 + 2), TpsNrOfControls)
         ' Each ignition map starts with 20 active points and cannot be set below 4.
-        NrIgnPointsMap1.Value = 20
+        NrIgnPointsMap1.Value = NrOfControls
         NrIgnPointsMap1.Minimum = 4
 
         drawigmap.DrawPointLabel(GroupBoxIgnMap2, xpos - 3, ypos - 18, NrOfControls)
@@ -49,18 +49,18 @@ Partial Public Class Form1
         Ign2AngleTps3 = CreateMapLine("angle", GroupBoxIgnMap2, xpos, ypos + 54 + 2, NrOfControls)
         Ign2AngleTps2 = CreateMapLine("angle", GroupBoxIgnMap2, xpos, ypos + 72 + 2, NrOfControls)
         Ign2AngleTps1 = CreateMapLine("angle", GroupBoxIgnMap2, xpos, ypos + 90 + 2, NrOfControls)
-        Ign2Tps = CreateMapLine("tps", GroupBoxIgnMap2, xpos - 48, ypos + (18 + 2), 5)
-        NrIgnPointsMap2.Value = 20
+        Ign2Tps = CreateMapLine("tps", GroupBoxIgnMap2, xpos - 48, ypos + (18 + 2), TpsNrOfControls)
+        NrIgnPointsMap2.Value = NrOfControls
         NrIgnPointsMap2.Minimum = 4
 
         xpos = 80
         ypos = 85
-        drawigmap.DrawPointLabel(GroupBoxPj1, xpos - 3, ypos - 18, 10)
-        Pj1Rpm = CreateMapLine("rpm", GroupBoxPj1, xpos, ypos, 10)
-        Pj1PwTps3 = CreateMapLine("pv", GroupBoxPj1, xpos, ypos + 18 + 2, 10)
-        Pj1PwTps2 = CreateMapLine("pv", GroupBoxPj1, xpos, ypos + 36 + 2, 10)
-        Pj1PwTps1 = CreateMapLine("pv", GroupBoxPj1, xpos, ypos + 54 + 2, 10)
-        Pj1Tps = CreateMapLine("tps", GroupBoxPj1, xpos - 48, ypos + (18 + 2), 3)
+        drawigmap.DrawPointLabel(GroupBoxPj1, xpos - 3, ypos - 18, PjNrOfControls)
+        Pj1Rpm = CreateMapLine("rpm", GroupBoxPj1, xpos, ypos, PjNrOfControls)
+        Pj1PwTps3 = CreateMapLine("pv", GroupBoxPj1, xpos, ypos + 18 + 2, PjNrOfControls)
+        Pj1PwTps2 = CreateMapLine("pv", GroupBoxPj1, xpos, ypos + 36 + 2, PjNrOfControls)
+        Pj1PwTps1 = CreateMapLine("pv", GroupBoxPj1, xpos, ypos + 54 + 2, PjNrOfControls)
+        Pj1Tps = CreateMapLine("tps", GroupBoxPj1, xpos - 48, ypos + (18 + 2), PjTpsNrOfControls)
         ' TPS controls are indexed from 1, and these three rows default to 0, 50 and 100.
         With Pj1Tps
             CType(.Tps(1), NumericUpDown).Value = 0
@@ -70,12 +70,12 @@ Partial Public Class Form1
 
         xpos = 80
         ypos = 85
-        drawigmap.DrawPointLabel(GroupBoxPj2, xpos - 3, ypos - 18, 10)
-        Pj2Rpm = CreateMapLine("rpm", GroupBoxPj2, xpos, ypos, 10)
-        Pj2PwTps3 = CreateMapLine("pv", GroupBoxPj2, xpos, ypos + 18 + 2, 10)
-        Pj2PwTps2 = CreateMapLine("pv", GroupBoxPj2, xpos, ypos + 36 + 2, 10)
-        Pj2PwTps1 = CreateMapLine("pv", GroupBoxPj2, xpos, ypos + 54 + 2, 10)
-        Pj2Tps = CreateMapLine("tps", GroupBoxPj2, xpos - 48, ypos + (18 + 2), 3)
+        drawigmap.DrawPointLabel(GroupBoxPj2, xpos - 3, ypos - 18, PjNrOfControls)
+        Pj2Rpm = CreateMapLine("rpm", GroupBoxPj2, xpos, ypos, PjNrOfControls)
+        Pj2PwTps3 = CreateMapLine("pv", GroupBoxPj2, xpos, ypos + 18 + 2, PjNrOfControls)
+        Pj2PwTps2 = CreateMapLine("pv", GroupBoxPj2, xpos, ypos + 36 + 2, PjNrOfControls)
+        Pj2PwTps1 = CreateMapLine("pv", GroupBoxPj2, xpos, ypos + 54 + 2, PjNrOfControls)
+        Pj2Tps = CreateMapLine("tps", GroupBoxPj2, xpos - 48, ypos + (18 + 2), PjTpsNrOfControls)
         With Pj2Tps
             CType(.Tps(1), NumericUpDown).Value = 0
             CType(.Tps(2), NumericUpDown).Value = 50
@@ -84,12 +84,12 @@ Partial Public Class Form1
 
         xpos = 80
         ypos = 85
-        drawigmap.DrawPointLabel(GroupBoxPv1, xpos - 3, ypos - 18, 10)
-        Pv1Rpm = CreateMapLine("rpm", GroupBoxPv1, xpos, ypos, 10)
-        Pv1AngleTps3 = CreateMapLine("pv", GroupBoxPv1, xpos, ypos + 18 + 2, 10)
-        Pv1AngleTps2 = CreateMapLine("pv", GroupBoxPv1, xpos, ypos + 36 + 2, 10)
-        Pv1AngleTps1 = CreateMapLine("pv", GroupBoxPv1, xpos, ypos + 54 + 2, 10)
-        Pv1Tps = CreateMapLine("tps", GroupBoxPv1, xpos - 48, ypos + (18 + 2), 3)
+        drawigmap.DrawPointLabel(GroupBoxPv1, xpos - 3, ypos - 18, PvNrOfControls)
+        Pv1Rpm = CreateMapLine("rpm", GroupBoxPv1, xpos, ypos, PvNrOfControls)
+        Pv1AngleTps3 = CreateMapLine("pv", GroupBoxPv1, xpos, ypos + 18 + 2, PvNrOfControls)
+        Pv1AngleTps2 = CreateMapLine("pv", GroupBoxPv1, xpos, ypos + 36 + 2, PvNrOfControls)
+        Pv1AngleTps1 = CreateMapLine("pv", GroupBoxPv1, xpos, ypos + 54 + 2, PvNrOfControls)
+        Pv1Tps = CreateMapLine("tps", GroupBoxPv1, xpos - 48, ypos + (18 + 2), PvTpsNrOfControls)
         With Pv1Tps
             CType(.Tps(1), NumericUpDown).Value = 0
             CType(.Tps(2), NumericUpDown).Value = 50
@@ -98,12 +98,12 @@ Partial Public Class Form1
 
         xpos = 80
         ypos = 85
-        drawigmap.DrawPointLabel(GroupBoxPv2, xpos - 3, ypos - 18, 10)
-        Pv2Rpm = CreateMapLine("rpm", GroupBoxPv2, xpos, ypos, 10)
-        Pv2AngleTps3 = CreateMapLine("pv", GroupBoxPv2, xpos, ypos + 18 + 2, 10)
-        Pv2AngleTps2 = CreateMapLine("pv", GroupBoxPv2, xpos, ypos + 36 + 2, 10)
-        Pv2AngleTps1 = CreateMapLine("pv", GroupBoxPv2, xpos, ypos + 54 + 2, 10)
-        Pv2Tps = CreateMapLine("tps", GroupBoxPv2, xpos - 48, ypos + (18 + 2), 3)
+        drawigmap.DrawPointLabel(GroupBoxPv2, xpos - 3, ypos - 18, PvNrOfControls)
+        Pv2Rpm = CreateMapLine("rpm", GroupBoxPv2, xpos, ypos, PvNrOfControls)
+        Pv2AngleTps3 = CreateMapLine("pv", GroupBoxPv2, xpos, ypos + 18 + 2, PvNrOfControls)
+        Pv2AngleTps2 = CreateMapLine("pv", GroupBoxPv2, xpos, ypos + 36 + 2, PvNrOfControls)
+        Pv2AngleTps1 = CreateMapLine("pv", GroupBoxPv2, xpos, ypos + 54 + 2, PvNrOfControls)
+        Pv2Tps = CreateMapLine("tps", GroupBoxPv2, xpos - 48, ypos + (18 + 2), PvTpsNrOfControls)
         With Pv2Tps
             CType(.Tps(1), NumericUpDown).Value = 0
             CType(.Tps(2), NumericUpDown).Value = 50
@@ -112,20 +112,20 @@ Partial Public Class Form1
 
         xpos = 50
         ypos = 70
-        drawigmap.DrawPointLabel(BoxSparkEnergy, xpos - 3, ypos - 18, 8)
-        SparkRpm = CreateMapLine("rpm", BoxSparkEnergy, xpos, ypos, 8)
-        SparkEnergy = CreateMapLine("pv", BoxSparkEnergy, xpos, ypos + 17, 8)
+        drawigmap.DrawPointLabel(BoxSparkEnergy, xpos - 3, ypos - 18, NrOfSparkControls)
+        SparkRpm = CreateMapLine("rpm", BoxSparkEnergy, xpos, ypos, NrOfSparkControls)
+        SparkEnergy = CreateMapLine("pv", BoxSparkEnergy, xpos, ypos + 17, NrOfSparkControls)
 
         ' Spark-energy RPM breakpoints default to 1000 rpm steps: i = 1 gives 8000 and i = 8 gives
         ' 15000.
         With SparkRpm
-            For i = 1 To 8
+            For i = 1 To NrOfSparkControls
                 CType(.Rpm(i), NumericUpDown).Value = 7000 + (i * 1000)
             Next i
         End With
 
         With SparkEnergy
-            For i = 1 To 8
+            For i = 1 To NrOfSparkControls
                 ' The limits are set before Value because NumericUpDown rejects a Value outside
                 ' its Minimum to Maximum range.
                 CType(.Pv(i), NumericUpDown).Minimum = 30
@@ -167,7 +167,7 @@ Partial Public Class Form1
             ' The file is plain text: the device type, a semicolon, the text of
             ' LabelSoftwareVer, a colon, then the string from CollectCalibration.
             ' OpenToolStripMenuItem_Click splits it on those same two delimiters.
-            Dim strData As String = "PDCI-15VT;" & LabelSoftwareVer.Text & ":"
+            Dim strData As String = DEVICE_NAME & ";" & LabelSoftwareVer.Text & ":"
             strData = strData & CollectCalibration()
             If strData = Nothing Then
                 MsgBox("Nothing to save!", vbOKOnly, "Error!")
@@ -249,7 +249,7 @@ Partial Public Class Form1
 
         deviceType = strData.Substring(0, ptr)
 
-        If Not deviceType = "PDCI-15VT" Then
+        If Not deviceType = DEVICE_NAME Then
             MsgBox("Incompatible data!", vbOKOnly, "Error!")
             Exit Sub
         End If
@@ -278,9 +278,9 @@ Partial Public Class Form1
         Dim counter As Byte
         Dim buffer(0 To 2048) As Byte
 
-        ' A value of 1 in the byte at address 1007 is treated as read protection, and programming
-        ' is refused while it is set.
-        AVR_SetAddress(1007)
+        ' A value of 1 in the byte at READ_PROTECT_ADDR is treated as read protection, and
+        ' programming is refused while it is set.
+        AVR_SetAddress(READ_PROTECT_ADDR)
         If AVR_ReadEeprom() = 1 Then
             LabelReadProtected.Visible = True
             MsgBox("Disable read protection before programming.", vbOKOnly, "")
@@ -371,10 +371,10 @@ Partial Public Class Form1
         LabelProgram.Text = "verifying"
         Application.DoEvents()
 
-        ' Reads back &H310 (784) bytes and compares them as a string with what was written, so a
-        ' match also requires the calibration to be that long. Only a match lets
+        ' Reads back LAST_AVR_ADDR (784) bytes and compares them as a string with what was written,
+        ' so a match also requires the calibration to be that long. Only a match lets
         ' AVR_ApplyNewSettings run.
-        If strData = ReadAllEep(&H310) Then
+        If strData = ReadAllEep(LAST_AVR_ADDR) Then
             AVR_ApplyNewSettings()
         Else
             comErr = 1
@@ -413,7 +413,7 @@ endsub:
         ' read is refused.
         LabelDescription.Text = ReadDescriptionFromAvr()
 
-        AVR_SetAddress(1007)
+        AVR_SetAddress(READ_PROTECT_ADDR)
         ' A protected device ends the handler here, before the timer and controls are disabled, so
         ' nothing has to be restored.
         If AVR_ReadEeprom() = 1 Then
@@ -436,7 +436,7 @@ endsub:
         LabelRead.Text = "reading"
         Application.DoEvents()
 
-        strData = ReadAllEep(&H310)
+        strData = ReadAllEep(LAST_AVR_ADDR)
 
         If comErr = 1 Then
             GoTo comerror
@@ -448,7 +448,7 @@ endsub:
         Application.DoEvents()
         ' A second full read must match the first exactly, and any difference counts as a
         ' communication error.
-        If Not strData = ReadAllEep(&H310) Then
+        If Not strData = ReadAllEep(LAST_AVR_ADDR) Then
             comErr = 1
         End If
 
@@ -522,7 +522,7 @@ endsub:
             GoTo end_tmr
         End If
 
-        AVR_SetAddress(1007)
+        AVR_SetAddress(READ_PROTECT_ADDR)
         If AVR_ReadEeprom() = 1 Then
             LabelReadProtected.Visible = True
         End If
@@ -576,14 +576,14 @@ end_tmr:
 
             ' Only a unit reporting PDCI-15VT gets read, program and read-protection access.
             ' Calibration files require the same type.
-            If AvrDeviceVerTxt = "PDCI-15VT" Then
+            If AvrDeviceVerTxt = DEVICE_NAME Then
                 LabelAVRconnect.Text = AvrDeviceVerTxt
                 ButtonRead.Enabled = True
                 ButtonProgram.Enabled = True
                 ReadProtectionToolStripMenuItem.Enabled = True
             End If
 
-            If Not AvrDeviceVerTxt = "PDCI-15VT" Then
+            If Not AvrDeviceVerTxt = DEVICE_NAME Then
                 LabelAVRconnect.Text = "not supported"
                 ButtonRead.Enabled = False
                 ButtonProgram.Enabled = False

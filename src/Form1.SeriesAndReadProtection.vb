@@ -248,9 +248,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Switches the unit into read protection: after the user confirms, it writes 1 at address 1007
-    ''' and then calls AVR_ApplyNewSettings. The handler does nothing if the label already shows the
-    ''' unit as protected.
+    ''' Switches the unit into read protection: after the user confirms, it writes 1 at
+    ''' READ_PROTECT_ADDR and then calls AVR_ApplyNewSettings. The handler does nothing if the label
+    ''' already shows the unit as protected.
     ''' </summary>
     Private Sub EnableReadProtectionToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles EnableReadProtectionToolStripMenuItem1.Click
         Dim result As Object
@@ -268,8 +268,8 @@ Partial Public Class Form1
         If result = MsgBoxResult.Yes Then
             LabelReadProtected.Visible = True
             'Enable read protection
-            AVR_SetAddress(1007)
-            ' The address 1007 is selected first and the value 1 is written there. The disable
+            AVR_SetAddress(READ_PROTECT_ADDR)
+            ' READ_PROTECT_ADDR is selected first and the value 1 is written there. The disable
             ' handler writes 0 to the same address, so these two values are the only ones the
             ' shown code puts at it.
             AVR_WriteEeprom(1)
@@ -280,8 +280,8 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' Takes the unit out of read protection: after the user confirms, it writes 0 at address 1007
-    ''' and hides the label. It does nothing while the label is hidden.
+    ''' Takes the unit out of read protection: after the user confirms, it writes 0 at
+    ''' READ_PROTECT_ADDR and hides the label. It does nothing while the label is hidden.
     ''' </summary>
     Private Sub DisableReadProtectionToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DisableReadProtectionToolStripMenuItem.Click
         Dim result As Object
@@ -298,7 +298,7 @@ Partial Public Class Form1
 
         If result = MsgBoxResult.Yes Then
             'Disable read protection
-            AVR_SetAddress(1007)
+            AVR_SetAddress(READ_PROTECT_ADDR)
             ' Here 0 replaces the 1 written by the enable handler. The label is hidden only after
             ' this write returns, so the form keeps showing the unit as protected until the write
             ' is done.

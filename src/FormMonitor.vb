@@ -22,8 +22,8 @@ Public Class FormMonitor
         Form1.Timer1.Enabled = False
 
 Restart:
-        AVR_SetAddress(&H205)
-        ' A value of 1 at &H205 shows the throttle readout; any other value hides it.
+        AVR_SetAddress(TPS_ENABLE_ADDR)
+        ' A value of 1 at TPS_ENABLE_ADDR shows the throttle readout; any other value hides it.
         If AVR_ReadEeprom() = 1 Then
             LabelTps.Visible = True
             LabelTps1.Visible = True
@@ -135,8 +135,8 @@ CloseMonitor:
         ExitButton = 1
         ' When the timer is off, only the flag is set and Timer1_Tick acts on it.
         If Timer1.Enabled = True Then
-            ' Flag 1 clears the D2XX receive buffer so no stale reply bytes are left.
-            FT_Purge(ftHandle, 1)
+            ' FT_PURGE_RX clears the D2XX receive buffer so no stale reply bytes are left.
+            FT_Purge(ftHandle, FT_PURGE_RX)
             Timer1.Enabled = False
             Form1.Enabled = True
             Form1.Timer1.Enabled = True

@@ -14,7 +14,7 @@ Public Class FormPvClosed
         Form1.Enabled = False
         Form1.Timer1.Enabled = False
 
-        AVR_SetAddress(635)
+        AVR_SetAddress(PV_CLOSED_ADDR)
         ' The low byte is read first and the high byte second, since VB evaluates left to right:
         ' bytes 44 and 1 give 44 + 1 * 256 = 300. This must run before TestPvClose overwrites the
         ' same address.
@@ -56,7 +56,7 @@ Public Class FormPvClosed
         ' Polling pauses so tick reads cannot interleave with the write. It resumes only if every
         ' step succeeds; otherwise the form closes with the timer off.
         Timer1.Enabled = False          'Wyłączenie odczytu błędów
-        AVR_SetAddress(635)             'Ustawienie adresu w AVR
+        AVR_SetAddress(PV_CLOSED_ADDR)  'Ustawienie adresu w AVR
         If comErr = 1 Then Close() : Exit Sub          'Wyjście w przypadku błędów
 
         ' The low byte goes first to match the read in Load: 300 gives 44, then (300 And &HFF00)

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Lets the user try a valve open position on the controller, kept at address 637, and then keep it
-''' or roll it back. Load remembers the stored value, pushes the main form's value through
+''' Lets the user try a valve open position on the controller, kept at PV_OPEN_ADDR, and then keep
+''' it or roll it back. Load remembers the stored value, pushes the main form's value through
 ''' TestPvopen and raises the flag with command 2, and Test repeats the push for the edited value.
 ''' Timer1 polls for valve errors. Closing restores avrPVopen and sends command 7, so the OK handler
 ''' must set that field before closing.
@@ -16,7 +16,7 @@ Public Class FormPvOpen
         Form1.Enabled = False
         Form1.Timer1.Enabled = False
 
-        AVR_SetAddress(637)                                                         'Ustawienie adresu na pozycja otwierania
+        AVR_SetAddress(PV_OPEN_ADDR)                                                'Ustawienie adresu na pozycja otwierania
         ' Two bytes are read, low then high: bytes 232 and 3 give 232 + 3 * 256 = 1000. The value
         ' is captured before TestPvopen overwrites the same address, so Cancel can restore it.
         avrPVopen = CType(AVR_ReadEeprom() + AVR_ReadEeprom() * 256, UInt32)        'Odczytanie pozycji otwierania z AVR i zapisanie w zmiennej
@@ -55,7 +55,7 @@ Public Class FormPvOpen
         ' Every controller call is followed by a comErr check. The first failure closes the form
         ' and leaves polling off.
         Timer1.Enabled = False          'Wyłączenie odczytu błędów
-        AVR_SetAddress(637)             'Ustawienie adresu w AVR
+        AVR_SetAddress(PV_OPEN_ADDR)    'Ustawienie adresu w AVR
         If comErr = 1 Then Close() : Exit Sub          'Wyjście w przypadku błędów
 
         ' The split mirrors the read in Load: 1000 gives 1000 And &HFF = 232, then (1000 And

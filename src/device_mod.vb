@@ -139,14 +139,14 @@ Module device_mod
 
             ' The static angle is stored as a two-byte count of tenths of a degree. A raw value of
             ' 125 shows as 12.5.
-            Form1.StaticAngle.Text = Convert16StrToDec(dataString.Substring(32, 4)) / 10
-            Form1.RevLimit1.Text = Convert16StrToDec(dataString.Substring(36, 4))
-            Form1.RevLimit2.Text = Convert16StrToDec(dataString.Substring(40, 4))
+            Form1.StaticAngle.Text = Convert16StrToDec(dataString.Substring(STATIC_ANGLE_ADDR * 2, 4)) / 10
+            Form1.RevLimit1.Text = Convert16StrToDec(dataString.Substring(REV_LIMIT_1_ADDR * 2, 4))
+            Form1.RevLimit2.Text = Convert16StrToDec(dataString.Substring(REV_LIMIT_2_ADDR * 2, 4))
             ' Single-byte fields use two hex characters. Two-byte fields use four and go through
             ' Convert16StrToDec.
-            Form1.DelayComp.Text = ConvertStrToDec(dataString.Substring(44, 2))
-            Form1.PulsesPerRev.Text = ConvertStrToDec(dataString.Substring(46, 2))
-            Form1.SelectedIgnitionMap.Text = ConvertStrToDec(dataString.Substring(48, 2))
+            Form1.DelayComp.Text = ConvertStrToDec(dataString.Substring(DELAY_COMP_ADDR * 2, 2))
+            Form1.PulsesPerRev.Text = ConvertStrToDec(dataString.Substring(PULSES_PER_REV_ADDR * 2, 2))
+            Form1.SelectedIgnitionMap.Text = ConvertStrToDec(dataString.Substring(SELECTED_IGN_MAP_ADDR * 2, 2))
 
             ' The five TPS breakpoints of map 1 start at byte 25 (&H19). The map objects' Tps,
             ' Angle, Rpm and Pv accessors are called with i + 1, so their first element is index
@@ -154,17 +154,17 @@ Module device_mod
             obj = Form1.Ign1Tps
             For i As Byte = 0 To 4
                 box = obj.Tps(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((25 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((IGN_MAP1_TPS_ADDR + i) * 2, 2))
             Next
 
             obj = Form1.Ign2Tps
             For i As Byte = 0 To 4
                 box = obj.Tps(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((30 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((IGN_MAP2_TPS_ADDR + i) * 2, 2))
             Next
 
-            Form1.NrIgnPointsMap1.Text = ConvertStrToDec(dataString.Substring(35 * 2, 2))
-            Form1.NrIgnPointsMap2.Text = ConvertStrToDec(dataString.Substring(36 * 2, 2))
+            Form1.NrIgnPointsMap1.Text = ConvertStrToDec(dataString.Substring(NR_IGN_POINTS_1_ADDR * 2, 2))
+            Form1.NrIgnPointsMap2.Text = ConvertStrToDec(dataString.Substring(NR_IGN_POINTS_2_ADDR * 2, 2))
 
             ' Map 1 angles are five rows, one per TPS breakpoint, each with 20 two-byte points in
             ' tenths of a degree. Row k starts at byte 37 + 40 × (k − 1). For example, row 2 point
@@ -172,7 +172,7 @@ Module device_mod
             obj = Form1.Ign1AngleTps1
             For i As Byte = 0 To 19
                 box = obj.Angle(i + 1)
-                box.Value = Convert16StrToDec(dataString.Substring((37 + i * 2) * 2, 4)) / 10
+                box.Value = Convert16StrToDec(dataString.Substring((IGN_MAP1_ANGLE_ADDR + i * 2) * 2, 4)) / 10
             Next
 
             obj = Form1.Ign1AngleTps2
@@ -204,7 +204,7 @@ Module device_mod
             obj = Form1.Ign2AngleTps1
             For i As Byte = 0 To 19
                 box = obj.Angle(i + 1)
-                box.Value = Convert16StrToDec(dataString.Substring((237 + i * 2) * 2, 4)) / 10
+                box.Value = Convert16StrToDec(dataString.Substring((IGN_MAP2_ANGLE_ADDR + i * 2) * 2, 4)) / 10
             Next
 
             obj = Form1.Ign2AngleTps2
@@ -236,32 +236,32 @@ Module device_mod
             obj = Form1.Ign1Rpm
             For i As Byte = 0 To 19
                 box = obj.Rpm(i + 1)
-                box.Value = Convert16StrToDec(dataString.Substring((437 + i * 2) * 2, 4))
+                box.Value = Convert16StrToDec(dataString.Substring((IGN_MAP1_REV_ADDR + i * 2) * 2, 4))
             Next
 
             obj = Form1.Ign2Rpm
             For i As Byte = 0 To 19
                 box = obj.Rpm(i + 1)
-                box.Value = Convert16StrToDec(dataString.Substring((477 + i * 2) * 2, 4))
+                box.Value = Convert16StrToDec(dataString.Substring((IGN_MAP2_REV_ADDR + i * 2) * 2, 4))
             Next
 
             ' CBool turns any non-zero byte into a checked box. The TPS close and open values are
             ' two-byte fields at bytes 518 and 520.
-            Form1.TpsEnable.Checked = CBool(ConvertStrToDec(dataString.Substring(1034, 2)))
-            Form1.TpsClose.Text = Convert16StrToDec(dataString.Substring(1036, 4))
-            Form1.TpsOpen.Text = Convert16StrToDec(dataString.Substring(1040, 4))
+            Form1.TpsEnable.Checked = CBool(ConvertStrToDec(dataString.Substring(TPS_ENABLE_ADDR * 2, 2)))
+            Form1.TpsClose.Text = Convert16StrToDec(dataString.Substring(TPS_MIN_ADDR * 2, 4))
+            Form1.TpsOpen.Text = Convert16StrToDec(dataString.Substring(TPS_MAX_ADDR * 2, 4))
 
             ' Each PJ output has three TPS breakpoint bytes: PJ1 at byte 522, PJ2 at byte 525.
             obj = Form1.Pj1Tps
             For i As Byte = 0 To 2
                 box = obj.Tps(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((522 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((PJ1_MAP_TPS_ADDR + i) * 2, 2))
             Next
 
             obj = Form1.Pj2Tps
             For i As Byte = 0 To 2
                 box = obj.Tps(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((525 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((PJ2_MAP_TPS_ADDR + i) * 2, 2))
             Next
 
             ' The pulse-width rows are 10 single-byte points each. The three PJ1 rows start at
@@ -269,7 +269,7 @@ Module device_mod
             obj = Form1.Pj1PwTps1
             For i As Byte = 0 To 9
                 box = obj.Pv(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((528 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((PJ1_MAP_PW_ADDR + i) * 2, 2))
             Next
 
             obj = Form1.Pj1PwTps2
@@ -287,7 +287,7 @@ Module device_mod
             obj = Form1.Pj2PwTps1
             For i As Byte = 0 To 9
                 box = obj.Pv(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((558 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((PJ2_MAP_PW_ADDR + i) * 2, 2))
             Next
 
             obj = Form1.Pj2PwTps2
@@ -306,36 +306,36 @@ Module device_mod
             obj = Form1.Pj1Rpm
             For i As Byte = 0 To 9
                 box = obj.Rpm(i + 1)
-                box.Value = Convert16StrToDec(dataString.Substring((588 + i * 2) * 2, 4))
+                box.Value = Convert16StrToDec(dataString.Substring((PJ1_MAP_REV_ADDR + i * 2) * 2, 4))
             Next
 
             obj = Form1.Pj2Rpm
             For i As Byte = 0 To 9
                 box = obj.Rpm(i + 1)
-                box.Value = Convert16StrToDec(dataString.Substring((608 + i * 2) * 2, 4))
+                box.Value = Convert16StrToDec(dataString.Substring((PJ2_MAP_REV_ADDR + i * 2) * 2, 4))
             Next
 
             ' The shift-light rpm is stored in hundreds. A raw 95 shows as 9500.
-            Form1.ShiftLight.Text = ConvertStrToDec(dataString.Substring(1256, 2)) * 100
+            Form1.ShiftLight.Text = ConvertStrToDec(dataString.Substring(SHIFT_LIGHT_RPM_ADDR * 2, 2)) * 100
             ' The kill time is read as a signed byte through ConvertStrToSignedDec.
-            Form1.KillTime.Text = ConvertStrToSignedDec(dataString.Substring(1258, 2))
-            Form1.SmartShift.Checked = CBool(ConvertStrToDec(dataString.Substring(1260, 2)))
-            Form1.TctMode.Checked = CBool(ConvertStrToDec(dataString.Substring(1262, 2)))
-            Form1.MapSwitch.Checked = CBool(ConvertStrToDec(dataString.Substring(1264, 2)))
+            Form1.KillTime.Text = ConvertStrToSignedDec(dataString.Substring(SHIFT_KILL_DLY_ADDR * 2, 2))
+            Form1.SmartShift.Checked = CBool(ConvertStrToDec(dataString.Substring(SMART_SHIFT_ADDR * 2, 2)))
+            Form1.TctMode.Checked = CBool(ConvertStrToDec(dataString.Substring(TCT_MODE_ADDR * 2, 2)))
+            Form1.MapSwitch.Checked = CBool(ConvertStrToDec(dataString.Substring(IGN_MAP_SW_ENABLE_ADDR * 2, 2)))
 
             ' The advance is a signed byte in tenths of a degree. A raw −15 shows as −1.5.
-            Form1.Advance.Text = ConvertStrToSignedDec(dataString.Substring(1266, 2)) / 10
-            Form1.SelectedPvMap.Text = ConvertStrToSignedDec(dataString.Substring(1268, 2))
-            Form1.PvClose.Text = Convert16StrToDec(dataString.Substring(1270, 4))
-            Form1.PvOpen.Text = Convert16StrToDec(dataString.Substring(1274, 4))
-            Form1.Deviation.Text = ConvertStrToSignedDec(dataString.Substring(1278, 2))
+            Form1.Advance.Text = ConvertStrToSignedDec(dataString.Substring(ADVANCE_ADDR * 2, 2)) / 10
+            Form1.SelectedPvMap.Text = ConvertStrToSignedDec(dataString.Substring(SELECTED_PV_MAP_ADDR * 2, 2))
+            Form1.PvClose.Text = Convert16StrToDec(dataString.Substring(PV_CLOSED_ADDR * 2, 4))
+            Form1.PvOpen.Text = Convert16StrToDec(dataString.Substring(PV_OPEN_ADDR * 2, 4))
+            Form1.Deviation.Text = ConvertStrToSignedDec(dataString.Substring(DIF_ANGLE_ADDR * 2, 2))
             ' PvTestEnable is loaded from byte 640, the address named POWERUP_ADDR.
-            Form1.PvTestEnable.Checked = CBool(ConvertStrToDec(dataString.Substring(1280, 2)))
+            Form1.PvTestEnable.Checked = CBool(ConvertStrToDec(dataString.Substring(POWERUP_ADDR * 2, 2)))
             ' Byte 641 (PV_INVERT_ADDR) goes into the module field rather than a control, so
             ' CollectCalibration can write it back unchanged.
-            PvInvert = ConvertStrToDec(dataString.Substring(1282, 2))
-            Form1.NrPvPoints1.Text = ConvertStrToSignedDec(dataString.Substring(1284, 2))
-            Form1.NrPvPoints2.Text = ConvertStrToSignedDec(dataString.Substring(1286, 2))
+            PvInvert = ConvertStrToDec(dataString.Substring(PV_INVERT_ADDR * 2, 2))
+            Form1.NrPvPoints1.Text = ConvertStrToSignedDec(dataString.Substring(NR_PV_POINTS_1_ADDR * 2, 2))
+            Form1.NrPvPoints2.Text = ConvertStrToSignedDec(dataString.Substring(NR_PV_POINTS_2_ADDR * 2, 2))
 
             ' The PV maps follow the PJ pattern. The TPS bytes are at 644 and 647, the angle rows
             ' are single bytes from 650 and 680, and the rpm tables are two-byte values from 710
@@ -343,19 +343,19 @@ Module device_mod
             obj = Form1.Pv1Tps
             For i As Byte = 0 To 2
                 box = obj.Tps(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((644 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((PV_MAP1_TPS_ADDR + i) * 2, 2))
             Next
 
             obj = Form1.Pv2Tps
             For i As Byte = 0 To 2
                 box = obj.Tps(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((647 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((PV_MAP2_TPS_ADDR + i) * 2, 2))
             Next
 
             obj = Form1.Pv1AngleTps1
             For i As Byte = 0 To 9
                 box = obj.Pv(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((650 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((PV_MAP1_ANGLE_ADDR + i) * 2, 2))
             Next
 
             obj = Form1.Pv1AngleTps2
@@ -373,7 +373,7 @@ Module device_mod
             obj = Form1.Pv2AngleTps1
             For i As Byte = 0 To 9
                 box = obj.Pv(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((680 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((PV_MAP2_ANGLE_ADDR + i) * 2, 2))
             Next
 
             obj = Form1.Pv2AngleTps2
@@ -391,42 +391,42 @@ Module device_mod
             obj = Form1.Pv1Rpm
             For i As Byte = 0 To 9
                 box = obj.Rpm(i + 1)
-                box.Value = Convert16StrToDec(dataString.Substring((710 + i * 2) * 2, 4))
+                box.Value = Convert16StrToDec(dataString.Substring((PV_MAP1_REV_ADDR + i * 2) * 2, 4))
             Next
 
             obj = Form1.Pv2Rpm
             For i As Byte = 0 To 9
                 box = obj.Rpm(i + 1)
-                box.Value = Convert16StrToDec(dataString.Substring((730 + i * 2) * 2, 4))
+                box.Value = Convert16StrToDec(dataString.Substring((PV_MAP2_REV_ADDR + i * 2) * 2, 4))
             Next
 
-            Form1.EnablePvMapSwitch.Checked = CBool(ConvertStrToDec(dataString.Substring(750 * 2, 2)))
-            Form1.HighLevelStop.Checked = CBool(ConvertStrToDec(dataString.Substring(751 * 2, 2)))
+            Form1.EnablePvMapSwitch.Checked = CBool(ConvertStrToDec(dataString.Substring(PV_MAP_SW_ENABLE_ADDR * 2, 2)))
+            Form1.HighLevelStop.Checked = CBool(ConvertStrToDec(dataString.Substring(STOP_SW_MODE_ADDR * 2, 2)))
 
             ' Spark energy is 8 single-byte points at CHARGE_POINT_ADDR (752). Its rpm axis is 8
             ' two-byte points from byte 760.
             obj = Form1.SparkEnergy
             For i As Byte = 0 To 7
                 box = obj.Pv(i + 1)
-                box.Value = ConvertStrToDec(dataString.Substring((752 + i) * 2, 2))
+                box.Value = ConvertStrToDec(dataString.Substring((CHARGE_POINT_ADDR + i) * 2, 2))
             Next
 
             obj = Form1.SparkRpm
             For i As Byte = 0 To 7
                 box = obj.Rpm(i + 1)
-                box.Value = Convert16StrToDec(dataString.Substring((760 + i * 2) * 2, 4))
+                box.Value = Convert16StrToDec(dataString.Substring((CHARGE_REV_ADDR + i * 2) * 2, 4))
             Next
 
-            Form1.Pj1Invert.Checked = CBool(ConvertStrToDec(dataString.Substring(776 * 2, 2)))
-            Form1.Pj2Invert.Checked = CBool(ConvertStrToDec(dataString.Substring(777 * 2, 2)))
+            Form1.Pj1Invert.Checked = CBool(ConvertStrToDec(dataString.Substring(PJ1_INVERT_POLARITY_ADDR * 2, 2)))
+            Form1.Pj2Invert.Checked = CBool(ConvertStrToDec(dataString.Substring(PJ2_INVERT_POLARITY_ADDR * 2, 2)))
             ' The trigger mode is a signed byte. The minimum starting rpm is a signed two-byte
             ' value at byte 779.
-            Form1.TriggerMode.Text = ConvertStrToSignedDec(dataString.Substring(778 * 2, 2))
-            Form1.MinStartingRpm.Text = Convert16StrToSignedDec(dataString.Substring(779 * 2, 4))
+            Form1.TriggerMode.Text = ConvertStrToSignedDec(dataString.Substring(TRIGGER_MODE_ADDR * 2, 2))
+            Form1.MinStartingRpm.Text = Convert16StrToSignedDec(dataString.Substring(MIN_STARTING_RPM_ADDR * 2, 4))
 
-            Form1.InvertPickupPolarity.Checked = CBool(ConvertStrToDec(dataString.Substring(781 * 2, 2)))
-            Form1.EnablePj1Pwm.Checked = CBool(ConvertStrToDec(dataString.Substring(782 * 2, 2)))
-            Form1.EnablePj2Pwm.Checked = CBool(ConvertStrToDec(dataString.Substring(783 * 2, 2)))
+            Form1.InvertPickupPolarity.Checked = CBool(ConvertStrToDec(dataString.Substring(INVERT_PICKUP_POLARITY_ADDR * 2, 2)))
+            Form1.EnablePj1Pwm.Checked = CBool(ConvertStrToDec(dataString.Substring(PJ1_PWM_ENABLE_ADDR * 2, 2)))
+            Form1.EnablePj2Pwm.Checked = CBool(ConvertStrToDec(dataString.Substring(PJ2_PWM_ENABLE_ADDR * 2, 2)))
 
         Catch
             ' This one message covers every failure in the parse, including a string too short for
@@ -764,7 +764,7 @@ Module device_mod
         ' (DESCRIPTION_ADDR). Each character comes from one AVR_ReadEeprom call.
         Dim str As String = ""
         Dim dataValue As Byte
-        AVR_SetAddress(0)
+        AVR_SetAddress(DESCRIPTION_ADDR)
         ' A comErr value of 1 is treated as a communication failure. If setting the address fails,
         ' nothing is read and an empty string is returned.
         If comErr = 1 Then
@@ -788,7 +788,7 @@ Module device_mod
         Dim dataValue As Byte
         Dim last As Byte
 
-        AVR_SetAddress(0)
+        AVR_SetAddress(DESCRIPTION_ADDR)
         If str.Length < 16 Then
             last = str.Length
             For i As Byte = last To 15
