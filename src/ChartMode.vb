@@ -22,13 +22,11 @@ Module ChartMode
         Form1.Chart1.ChartAreas(0).Area3DStyle.IsRightAngleAxes = True
 
         ' Add the different TPS series of data and change it properties
-        Dim myIgnTps As ClassDrawIgnMap, numCtrl As NumericUpDown, tpsStr As String
+        Dim tpsStr As String
         ' Series index k pairs with throttle control Tps(k + 1), so series 0 to 4 follow controls
         ' 1 to 5 of Ign1Tps.
         For k As Byte = 0 To 4
-            myIgnTps = Form1.Ign1Tps
-            numCtrl = myIgnTps.Tps(k + 1)
-            tpsStr = numCtrl.Value
+            tpsStr = Form1.Ign1Tps.Tps(k + 1).Value
             ' Each call adds four series, so running ChartInit a second time would leave the chart
             ' with more than five; DrawIgnChart only ever fills series 0 to 4.
             If k > 0 Then Form1.Chart1.Series.Add(CStr(k)) 'First one, created already -->  Do not create a new one
@@ -59,9 +57,7 @@ Module ChartMode
 
         ' Add the different TPS series of data and change it properties - MAP 2
         For k As Byte = 0 To 4
-            myIgnTps = Form1.Ign2Tps
-            numCtrl = myIgnTps.Tps(k + 1)
-            tpsStr = numCtrl.Value
+            tpsStr = Form1.Ign2Tps.Tps(k + 1).Value
             If k > 0 Then Form1.Chart2.Series.Add(CStr(k)) 'First one, created already -->  Do not create a new one
             Form1.Chart2.Series(k).Name = "TPS " + tpsStr + "%"
             Form1.Chart2.Series(k).ChartType = DataVisualization.Charting.SeriesChartType.FastLine
@@ -75,18 +71,14 @@ Module ChartMode
     Sub IgnChartRename()
         ' Only renames, so ChartInit must already have created all five series in both charts;
         ' point data and styling are left as they are.
-        Dim myIgnTps As ClassDrawIgnMap, numCtrl As NumericUpDown, tpsStr As String
+        Dim tpsStr As String
         For k As Byte = 0 To 4
-            myIgnTps = Form1.Ign1Tps
-            numCtrl = myIgnTps.Tps(k + 1)
-            tpsStr = numCtrl.Value
+            tpsStr = Form1.Ign1Tps.Tps(k + 1).Value
             Form1.Chart1.Series(k).Name = "TPS " + tpsStr + "%"
         Next
 
         For k As Byte = 0 To 4
-            myIgnTps = Form1.Ign2Tps
-            numCtrl = myIgnTps.Tps(k + 1)
-            tpsStr = numCtrl.Value
+            tpsStr = Form1.Ign2Tps.Tps(k + 1).Value
             Form1.Chart2.Series(k).Name = "TPS " + tpsStr + "%"
         Next
     End Sub
@@ -96,7 +88,6 @@ Module ChartMode
     ''' padded at both ends, then five angle arrays bound against it, one per throttle series.
     ''' </summary>
     Sub DrawIgnChart()
-        Dim afmap As ClassDrawIgnMap, numCtrl As NumericUpDown
         ' Index 0 and the slot after the last speed hold padding points around the user's values,
         ' hence 22 slots for 20 angle controls.
         Dim angles(21) As Decimal, rpms(21) As UInt16
@@ -107,13 +98,10 @@ Module ChartMode
         If Form1.FormLoadInit = 0 Then Return
 
         'Copy first values to another array because the CHART interface problemes
-        afmap = Form1.Ign1Rpm
-        numCtrl = Nothing
         ' Only the first N speed controls are read, N being the point count set by the user; slots
         ' past N + 1 are not rewritten here.
         For i = 1 To CByte(Form1.NrIgnPointsMap1.Value)
-            numCtrl = afmap.Rpm(i)
-            rpms(i) = numCtrl.Value
+            rpms(i) = Form1.Ign1Rpm.Rpm(i).Value
         Next
 
         ' The padding point sits 500 rpm below the first speed, so a first speed of 1000 puts slot
@@ -138,13 +126,10 @@ Module ChartMode
         ''
 
         ' TPS 0%
-        afmap = Form1.Ign1AngleTps1
-        numCtrl = Nothing
         ' Angles are always read from all 20 controls, whatever the speed point count, and slot i
         ' of the angle array is plotted at slot i of the speed array.
-        For i = 1 To 20
-            numCtrl = afmap.Angle(i)
-            angles(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfControls
+            angles(i) = Form1.Ign1AngleTps1.Angle(i).Value
         Next
         ' Copying the edge angles flattens the curve out to the padding speeds; for a first angle
         ' of 10, slot 0 plots 10 at the left padding speed.
@@ -155,44 +140,32 @@ Module ChartMode
         Form1.Chart1.Series(0).Points.DataBindXY(rpms, angles)
 
         ' TPS 25%
-        afmap = Form1.Ign1AngleTps2
-        numCtrl = Nothing
-        For i = 1 To 20
-            numCtrl = afmap.Angle(i)
-            angles(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfControls
+            angles(i) = Form1.Ign1AngleTps2.Angle(i).Value
         Next
         angles(0) = angles(1)
         angles(21) = angles(20)
         Form1.Chart1.Series(1).Points.DataBindXY(rpms, angles)
 
         ' TPS 50%
-        afmap = Form1.Ign1AngleTps3
-        numCtrl = Nothing
-        For i = 1 To 20
-            numCtrl = afmap.Angle(i)
-            angles(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfControls
+            angles(i) = Form1.Ign1AngleTps3.Angle(i).Value
         Next
         angles(0) = angles(1)
         angles(21) = angles(20)
         Form1.Chart1.Series(2).Points.DataBindXY(rpms, angles)
 
         ' TPS 75%
-        afmap = Form1.Ign1AngleTps4
-        numCtrl = Nothing
-        For i = 1 To 20
-            numCtrl = afmap.Angle(i)
-            angles(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfControls
+            angles(i) = Form1.Ign1AngleTps4.Angle(i).Value
         Next
         angles(0) = angles(1)
         angles(21) = angles(20)
         Form1.Chart1.Series(3).Points.DataBindXY(rpms, angles)
 
         ' TPS 100%
-        afmap = Form1.Ign1AngleTps5
-        numCtrl = Nothing
-        For i = 1 To 20
-            numCtrl = afmap.Angle(i)
-            angles(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfControls
+            angles(i) = Form1.Ign1AngleTps5.Angle(i).Value
         Next
         angles(0) = angles(1)
         angles(21) = angles(20)
@@ -203,13 +176,10 @@ Module ChartMode
         ''
 
         'Copy first values to another array because the CHART interface problemes
-        afmap = Form1.Ign2Rpm
-        numCtrl = Nothing
         ' The same speed array is reused for map 2, so any slot this map's loop and padding do not
         ' reach still holds map 1's value.
         For i = 1 To CByte(Form1.NrIgnPointsMap2.Value)
-            numCtrl = afmap.Rpm(i)
-            rpms(i) = numCtrl.Value
+            rpms(i) = Form1.Ign2Rpm.Rpm(i).Value
         Next
 
         rpms(0) = rpms(1) - 500
@@ -227,11 +197,8 @@ Module ChartMode
         ''
 
         ' TPS 0%
-        afmap = Form1.Ign2AngleTps1
-        numCtrl = Nothing
-        For i = 1 To 20
-            numCtrl = afmap.Angle(i)
-            angles(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfControls
+            angles(i) = Form1.Ign2AngleTps1.Angle(i).Value
         Next
         angles(0) = angles(1)
         angles(21) = angles(20)
@@ -239,44 +206,32 @@ Module ChartMode
         Form1.Chart2.Series(0).Points.DataBindXY(rpms, angles)
 
         ' TPS 25%
-        afmap = Form1.Ign2AngleTps2
-        numCtrl = Nothing
-        For i = 1 To 20
-            numCtrl = afmap.Angle(i)
-            angles(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfControls
+            angles(i) = Form1.Ign2AngleTps2.Angle(i).Value
         Next
         angles(0) = angles(1)
         angles(21) = angles(20)
         Form1.Chart2.Series(1).Points.DataBindXY(rpms, angles)
 
         ' TPS 50%
-        afmap = Form1.Ign2AngleTps3
-        numCtrl = Nothing
-        For i = 1 To 20
-            numCtrl = afmap.Angle(i)
-            angles(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfControls
+            angles(i) = Form1.Ign2AngleTps3.Angle(i).Value
         Next
         angles(0) = angles(1)
         angles(21) = angles(20)
         Form1.Chart2.Series(2).Points.DataBindXY(rpms, angles)
 
         ' TPS 75%
-        afmap = Form1.Ign2AngleTps4
-        numCtrl = Nothing
-        For i = 1 To 20
-            numCtrl = afmap.Angle(i)
-            angles(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfControls
+            angles(i) = Form1.Ign2AngleTps4.Angle(i).Value
         Next
         angles(0) = angles(1)
         angles(21) = angles(20)
         Form1.Chart2.Series(3).Points.DataBindXY(rpms, angles)
 
         ' TPS 100%
-        afmap = Form1.Ign2AngleTps5
-        numCtrl = Nothing
-        For i = 1 To 20
-            numCtrl = afmap.Angle(i)
-            angles(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfControls
+            angles(i) = Form1.Ign2AngleTps5.Angle(i).Value
         Next
         angles(0) = angles(1)
         angles(21) = angles(20)

@@ -33,17 +33,13 @@ Module ChartPvMod
 
         End With
 
-        Dim PvTps As ClassDrawIgnMap
-        Dim PvTps_Value As NumericUpDown
         Dim PvTpsText As String
 
         For i As Byte = 0 To 2 Step 1
 
-            PvTps = Form1.Pv1Tps
             ' The Tps controls are indexed from 1, so series i takes throttle control i + 1.
-            PvTps_Value = PvTps.Tps(i + 1)
             ' The control's Decimal value is converted implicitly to text for the series name.
-            PvTpsText = PvTps_Value.Value
+            PvTpsText = Form1.Pv1Tps.Tps(i + 1).Value
 
             ' The new series is first named "1" or "2" and is renamed just below.
             If i > 0 Then Form1.ChartPv1.Series.Add(CStr(i))
@@ -81,9 +77,7 @@ Module ChartPvMod
 
         For i As Byte = 0 To 2 Step 1
 
-            PvTps = Form1.Pv2Tps
-            PvTps_Value = PvTps.Tps(i + 1)
-            PvTpsText = PvTps_Value.Value
+            PvTpsText = Form1.Pv2Tps.Tps(i + 1).Value
 
             If i > 0 Then Form1.ChartPv2.Series.Add(CStr(i))
 
@@ -104,22 +98,16 @@ Module ChartPvMod
     ''' </summary>
     Public Sub PvChartRename()
 
-        Dim PvTps As ClassDrawIgnMap
-        Dim PvTps_Value As NumericUpDown
         Dim PvTpsText As String
 
         For i As Byte = 0 To 2 Step 1
-            PvTps = Form1.Pv1Tps
-            PvTps_Value = PvTps.Tps(i + 1)
-            PvTpsText = PvTps_Value.Value
+            PvTpsText = Form1.Pv1Tps.Tps(i + 1).Value
             With Form1.ChartPv1.Series(i)
                 .Name = "TPS " & PvTpsText & "%"
             End With
         Next
         For i As Byte = 0 To 2 Step 1
-            PvTps = Form1.Pv2Tps
-            PvTps_Value = PvTps.Tps(i + 1)
-            PvTpsText = PvTps_Value.Value
+            PvTpsText = Form1.Pv2Tps.Tps(i + 1).Value
             With Form1.ChartPv2.Series(i)
                 .Name = "TPS " & PvTpsText & "%"
             End With
@@ -133,18 +121,14 @@ Module ChartPvMod
     ''' </summary>
     Public Sub PvDrawChart()
 
-        Dim PvRpm As ClassDrawIgnMap
-        Dim PvRpm_Value As NumericUpDown
 
         ' Holds 12 entries. Index 0 and index NrPvPoints1 + 1 are padding points around the real
         ' rpm points in 1..NrPvPoints1.
         Dim PvGraphRpm(11) As UInt16
 
-        PvRpm = Form1.Pv1Rpm
 
         For i As Byte = 1 To Form1.NrPvPoints1.Value Step 1
-            PvRpm_Value = PvRpm.Rpm(i)
-            PvGraphRpm(i) = PvRpm_Value.Value
+            PvGraphRpm(i) = Form1.Pv1Rpm.Rpm(i).Value
         Next
 
         ' Adds a padding point 500 rpm below the first real point. For example, a first rpm of
@@ -167,16 +151,12 @@ Module ChartPvMod
             .AxisX.Maximum = PvGraphRpm(Form1.NrPvPoints1.Value) + 1000
         End With
 
-        Dim PvAngle As ClassDrawIgnMap
-        Dim PvAngle_Value As NumericUpDown
         Dim PvAngleValue(11) As Decimal
 
-        PvAngle = Form1.Pv1AngleTps1
 
         ' Ten angle values are always read, whatever NrPvPoints1 is. Pv is indexed from 1.
-        For i As Byte = 1 To 10 Step 1
-            PvAngle_Value = PvAngle.Pv(i)
-            PvAngleValue(i) = PvAngle_Value.Value
+        For i As Byte = 1 To Form1.PvNrOfControls Step 1
+            PvAngleValue(i) = Form1.Pv1AngleTps1.Pv(i).Value
         Next
 
         ' The end values are copied so that each curve runs flat out to its padding points.
@@ -187,11 +167,9 @@ Module ChartPvMod
         ' throttle curves of the chart.
         Form1.ChartPv1.Series(0).Points.DataBindXY(PvGraphRpm, PvAngleValue)
 
-        PvAngle = Form1.Pv1AngleTps2
 
-        For i As Byte = 1 To 10 Step 1
-            PvAngle_Value = PvAngle.Pv(i)
-            PvAngleValue(i) = PvAngle_Value.Value
+        For i As Byte = 1 To Form1.PvNrOfControls Step 1
+            PvAngleValue(i) = Form1.Pv1AngleTps2.Pv(i).Value
         Next
 
         PvAngleValue(0) = PvAngleValue(1)
@@ -199,11 +177,9 @@ Module ChartPvMod
 
         Form1.ChartPv1.Series(1).Points.DataBindXY(PvGraphRpm, PvAngleValue)
 
-        PvAngle = Form1.Pv1AngleTps3
 
-        For i As Byte = 1 To 10 Step 1
-            PvAngle_Value = PvAngle.Pv(i)
-            PvAngleValue(i) = PvAngle_Value.Value
+        For i As Byte = 1 To Form1.PvNrOfControls Step 1
+            PvAngleValue(i) = Form1.Pv1AngleTps3.Pv(i).Value
         Next
 
         PvAngleValue(0) = PvAngleValue(1)
@@ -213,11 +189,9 @@ Module ChartPvMod
 
         ' The rpm array is reused for the second chart; entries 1 to NrPvPoints2 and the padding
         ' points are overwritten.
-        PvRpm = Form1.Pv2Rpm
 
         For i As Byte = 1 To Form1.NrPvPoints2.Value Step 1
-            PvRpm_Value = PvRpm.Rpm(i)
-            PvGraphRpm(i) = PvRpm_Value.Value
+            PvGraphRpm(i) = Form1.Pv2Rpm.Rpm(i).Value
         Next
 
         PvGraphRpm(0) = PvGraphRpm(1) - 500
@@ -234,11 +208,9 @@ Module ChartPvMod
 
         ' The angle array is refilled for each of the second chart's series in the same way as for
         ' the first chart.
-        PvAngle = Form1.Pv2AngleTps1
 
-        For i As Byte = 1 To 10 Step 1
-            PvAngle_Value = PvAngle.Pv(i)
-            PvAngleValue(i) = PvAngle_Value.Value
+        For i As Byte = 1 To Form1.PvNrOfControls Step 1
+            PvAngleValue(i) = Form1.Pv2AngleTps1.Pv(i).Value
         Next
 
         PvAngleValue(0) = PvAngleValue(1)
@@ -246,11 +218,9 @@ Module ChartPvMod
 
         Form1.ChartPv2.Series(0).Points.DataBindXY(PvGraphRpm, PvAngleValue)
 
-        PvAngle = Form1.Pv2AngleTps2
 
-        For i As Byte = 1 To 10 Step 1
-            PvAngle_Value = PvAngle.Pv(i)
-            PvAngleValue(i) = PvAngle_Value.Value
+        For i As Byte = 1 To Form1.PvNrOfControls Step 1
+            PvAngleValue(i) = Form1.Pv2AngleTps2.Pv(i).Value
         Next
 
         PvAngleValue(0) = PvAngleValue(1)
@@ -258,11 +228,9 @@ Module ChartPvMod
 
         Form1.ChartPv2.Series(1).Points.DataBindXY(PvGraphRpm, PvAngleValue)
 
-        PvAngle = Form1.Pv2AngleTps3
 
-        For i As Byte = 1 To 10 Step 1
-            PvAngle_Value = PvAngle.Pv(i)
-            PvAngleValue(i) = PvAngle_Value.Value
+        For i As Byte = 1 To Form1.PvNrOfControls Step 1
+            PvAngleValue(i) = Form1.Pv2AngleTps3.Pv(i).Value
         Next
 
         PvAngleValue(0) = PvAngleValue(1)

@@ -26,19 +26,15 @@ Module ChartSparkEnergyMod
     End Sub
 
     Sub DrawSparkEnergyChart()
-        Dim afmap As ClassDrawIgnMap, numCtrl As NumericUpDown
         ' Slots 0 and 9 hold padding points around the eight fixed speed and energy values.
         Dim pulses(9) As Decimal, rpms(9) As UInt16
         Dim i As Byte
 
         'Copy first values to another array because the CHART interface problemes
-        afmap = Form1.SparkRpm
-        numCtrl = Nothing
         ' The count is fixed at eight here, not taken from a user setting, so all ten slots are
         ' rewritten on every call.
-        For i = 1 To 8
-            numCtrl = afmap.Rpm(i)
-            rpms(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfSparkControls
+            rpms(i) = Form1.SparkRpm.Rpm(i).Value
         Next
 
         rpms(0) = rpms(1) - 500
@@ -53,11 +49,8 @@ Module ChartSparkEnergyMod
         Form1.ChartSparkEnergy.ChartAreas(0).AxisX.Minimum = rpms(0)
         Form1.ChartSparkEnergy.ChartAreas(0).AxisX.Maximum = rpms(8) + 1000
 
-        afmap = Form1.SparkEnergy
-        numCtrl = Nothing
-        For i = 1 To 8
-            numCtrl = afmap.Pv(i)
-            pulses(i) = numCtrl.Value
+        For i = 1 To Form1.NrOfSparkControls
+            pulses(i) = Form1.SparkEnergy.Pv(i).Value
         Next
         ' The first and last energy values are repeated at the padding speeds so the line runs
         ' flat to both axis ends.

@@ -33,12 +33,6 @@ Module createExcelFile_mod
     ''' </summary>
     Dim workSheet As ExcelWorksheet
     ''' <summary>
-    ''' createExcelFile and importExcelFile declare Using locals with these same names, and those
-    ''' locals hide these fields inside their blocks.
-    ''' </summary>
-    Dim newFile As FileStream
-    Dim xPackage As ExcelPackage
-    ''' <summary>
     ''' Set by DrawChart on every call and left pointing at the last chart and series it created.
     ''' </summary>
     Dim xchart As ExcelChart
@@ -295,8 +289,6 @@ Module createExcelFile_mod
         ' in row 3.
         For i As UInteger = horizontalPos To horizontalPos + nrPositions - 1 Step 1
             num = CStr(i - horizontalPos + 1)
-            position = ""
-
             position = "[" & num & "]"
             workSheet.Cells(verticalPos, i).Value = position
         Next
@@ -306,7 +298,7 @@ Module createExcelFile_mod
 
 
         ' "deg" goes in AA5:AA12, one entry per throttle row.
-        For i As UInteger = 1 To 8 Step 1
+        For i As UInteger = 1 To nrIgnTpsPositions Step 1
             workSheet.Cells(verticalPos + i + 1, horizontalPos + nrPositions).Value = unit
 
         Next
@@ -354,12 +346,10 @@ Module createExcelFile_mod
     ''' is i + horizontalPos, so horizontalPos is the column just left of the first data cell.
     ''' </summary>
     Private Sub WriteRpmData(ByVal dataCls As ClassDrawIgnMap, verticalPos As UInteger, horizontalPos As UInteger, nrPositions As UInteger)
-        Dim numRpmElement As NumericUpDown
 
         With dataCls
             For i As UInteger = 1 To nrPositions Step 1
-                numRpmElement = CType(.Rpm(i), NumericUpDown)
-                workSheet.Cells(verticalPos, i + horizontalPos).Value = numRpmElement.Value
+                workSheet.Cells(verticalPos, i + horizontalPos).Value = .Rpm(i).Value
                 workSheet.Cells(verticalPos, i + horizontalPos).Style.Font.Size = 7
             Next
         End With
@@ -369,12 +359,10 @@ Module createExcelFile_mod
     ''' Same row layout as WriteRpmData, taken from Oil(i) and shown as whole numbers.
     ''' </summary>
     Private Sub WriteOilData(ByVal dataCls As ClassDrawIgnMap, verticalPos As UInteger, horizontalPos As UInteger, nrPositions As UInteger)
-        Dim numOilElement As NumericUpDown
 
         With dataCls
             For i As UInteger = 1 To nrPositions Step 1
-                numOilElement = CType(.Oil(i), NumericUpDown)
-                workSheet.Cells(verticalPos, i + horizontalPos).Value = numOilElement.Value
+                workSheet.Cells(verticalPos, i + horizontalPos).Value = .Oil(i).Value
                 workSheet.Cells(verticalPos, i + horizontalPos).Style.Font.Size = 7
                 workSheet.Cells(verticalPos, horizontalPos + i).Style.Numberformat.Format = "0"
             Next
@@ -386,12 +374,10 @@ Module createExcelFile_mod
     ''' "0.0" format comes from DrawIgnTable.
     ''' </summary>
     Private Sub WriteAngleData(ByVal dataCls As ClassDrawIgnMap, verticalPos As UInteger, horizontalPos As UInteger, nrPositions As UInteger)
-        Dim numAngleElement As NumericUpDown
 
         With dataCls
             For i As UInteger = 1 To nrPositions Step 1
-                numAngleElement = CType(.Angle(i), NumericUpDown)
-                workSheet.Cells(verticalPos, i + horizontalPos).Value = numAngleElement.Value
+                workSheet.Cells(verticalPos, i + horizontalPos).Value = .Angle(i).Value
             Next
         End With
     End Sub
@@ -401,12 +387,10 @@ Module createExcelFile_mod
     ''' just below the last value, 13 giving rows 12 down to 5.
     ''' </summary>
     Private Sub WriteTpsData(ByVal dataCls As ClassDrawIgnMap, verticalPos As UInteger, horizontalPos As UInteger, nrPositions As UInteger)
-        Dim numTpsElement As NumericUpDown
 
         With dataCls
             For i As UInteger = 1 To nrPositions Step 1
-                numTpsElement = CType(.Tps(i), NumericUpDown)
-                workSheet.Cells(verticalPos - i, horizontalPos).Value = numTpsElement.Value
+                workSheet.Cells(verticalPos - i, horizontalPos).Value = .Tps(i).Value
             Next
         End With
 
@@ -424,22 +408,11 @@ Module createExcelFile_mod
         xchart.SetPosition(CInt(yPosition), CInt(xPosition))
         xchart.SetSize(CInt(xSize), CInt(ySize))
 
-        ' Despite the names, yAxis is used as the grid's first column (C) and xAxis as its header
-        ' row (3).
-        Dim yAxis As UInteger = 3
-        Dim xAxis As UInteger = 3
-
-        Dim nrIgnMapPositionsLocal As UInteger = nrIgnMapPositions
-
-        Dim serieRange As ExcelAddress
-
         ' For i = 1..8, series values are row i + 4, C to Z (rows 5–12). X values are the RPM row
         ' C4:Z4. Each series is named after its TPS cell in column B of the same row.
-        For i As UInteger = 1 To 8 Step 1
-            serie = xchart.Series.Add(workSheet.Cells(xAxis + i + 1, yAxis, xAxis + i + 1, yAxis + nrIgnMapPositionsLocal - 1), workSheet.Cells(xAxis + 1, yAxis, xAxis + 1, yAxis + nrIgnMapPositionsLocal - 1))
-            serieRange = workSheet.Cells(xAxis + i + 1, yAxis - 1)
-
-            serie.HeaderAddress = serieRange
+        For i As UInteger = 1 To nrIgnTpsPositions Step 1
+            serie = xchart.Series.Add(workSheet.Cells(IgnMapVerticalPos + i + 1, IgnMapHorizontalPos, IgnMapVerticalPos + i + 1, IgnMapHorizontalPos + nrIgnMapPositions - 1), workSheet.Cells(IgnMapVerticalPos + 1, IgnMapHorizontalPos, IgnMapVerticalPos + 1, IgnMapHorizontalPos + nrIgnMapPositions - 1))
+            serie.HeaderAddress = workSheet.Cells(IgnMapVerticalPos + i + 1, IgnMapHorizontalPos - 1)
 
         Next
 
@@ -538,12 +511,10 @@ Module createExcelFile_mod
     ''' turns into 0. The loop counter is Byte, so nrPositions above 255 would overflow.
     ''' </summary>
     Private Sub readRpmData(ByVal dataCls As ClassDrawIgnMap, verticalPos As UInteger, horizontalPos As UInteger, nrPositions As UInteger)
-        Dim numRpmElement As NumericUpDown
 
         With dataCls
             For i As Byte = 1 To nrPositions Step 1
-                numRpmElement = CType(.Rpm(i), NumericUpDown)
-                numRpmElement.Value = CDec(workSheet.Cells(verticalPos, horizontalPos + i).Value)
+                .Rpm(i).Value = CDec(workSheet.Cells(verticalPos, horizontalPos + i).Value)
 
             Next
         End With
@@ -554,12 +525,10 @@ Module createExcelFile_mod
     ''' throws into importExcelFile's Catch.
     ''' </summary>
     Private Sub readAngleData(ByVal dataCls As ClassDrawIgnMap, verticalPos As UInteger, horizontalPos As UInteger, nrPositions As UInteger)
-        Dim numAngleElement As NumericUpDown
 
         With dataCls
             For i As Byte = 1 To nrPositions Step 1
-                numAngleElement = CType(.Angle(i), NumericUpDown)
-                numAngleElement.Value = CDec(workSheet.Cells(verticalPos, horizontalPos + i).Value)
+                .Angle(i).Value = CDec(workSheet.Cells(verticalPos, horizontalPos + i).Value)
 
             Next
         End With
@@ -569,11 +538,9 @@ Module createExcelFile_mod
     ''' Inverse of WriteOilData, using the same row and column arithmetic.
     ''' </summary>
     Private Sub readOilData(ByVal dataCls As ClassDrawIgnMap, verticalPos As UInteger, horizontalPos As UInteger, nrPositions As UInteger)
-        Dim numOilElement As NumericUpDown
         With dataCls
             For i As Byte = 1 To nrPositions Step 1
-                numOilElement = CType(.Oil(i), NumericUpDown)
-                numOilElement.Value = CDec(workSheet.Cells(verticalPos, horizontalPos + i).Value)
+                .Oil(i).Value = CDec(workSheet.Cells(verticalPos, horizontalPos + i).Value)
 
             Next
         End With
@@ -584,12 +551,10 @@ Module createExcelFile_mod
     ''' from row 12 when verticalPos is 13.
     ''' </summary>
     Private Sub readTpsData(ByVal dataCls As ClassDrawIgnMap, verticalPos As UInteger, horizontalPos As UInteger, nrPositions As UInteger)
-        Dim numTpsElement As NumericUpDown
 
         With dataCls
             For i As Byte = 1 To nrPositions Step 1
-                numTpsElement = CType(.Tps(i), NumericUpDown)
-                numTpsElement.Value = CDec(workSheet.Cells(verticalPos - i, horizontalPos).Value)
+                .Tps(i).Value = CDec(workSheet.Cells(verticalPos - i, horizontalPos).Value)
             Next
         End With
     End Sub

@@ -63,9 +63,9 @@ Partial Public Class Form1
         Pj1Tps = CreateMapLine("tps", GroupBoxPj1, xpos - 48, ypos + (18 + 2), PjTpsNrOfControls)
         ' TPS controls are indexed from 1, and these three rows default to 0, 50 and 100.
         With Pj1Tps
-            CType(.Tps(1), NumericUpDown).Value = 0
-            CType(.Tps(2), NumericUpDown).Value = 50
-            CType(.Tps(3), NumericUpDown).Value = 100
+            .Tps(1).Value = 0
+            .Tps(2).Value = 50
+            .Tps(3).Value = 100
         End With
 
         xpos = 80
@@ -77,9 +77,9 @@ Partial Public Class Form1
         Pj2PwTps1 = CreateMapLine("pv", GroupBoxPj2, xpos, ypos + 54 + 2, PjNrOfControls)
         Pj2Tps = CreateMapLine("tps", GroupBoxPj2, xpos - 48, ypos + (18 + 2), PjTpsNrOfControls)
         With Pj2Tps
-            CType(.Tps(1), NumericUpDown).Value = 0
-            CType(.Tps(2), NumericUpDown).Value = 50
-            CType(.Tps(3), NumericUpDown).Value = 100
+            .Tps(1).Value = 0
+            .Tps(2).Value = 50
+            .Tps(3).Value = 100
         End With
 
         xpos = 80
@@ -91,9 +91,9 @@ Partial Public Class Form1
         Pv1AngleTps1 = CreateMapLine("pv", GroupBoxPv1, xpos, ypos + 54 + 2, PvNrOfControls)
         Pv1Tps = CreateMapLine("tps", GroupBoxPv1, xpos - 48, ypos + (18 + 2), PvTpsNrOfControls)
         With Pv1Tps
-            CType(.Tps(1), NumericUpDown).Value = 0
-            CType(.Tps(2), NumericUpDown).Value = 50
-            CType(.Tps(3), NumericUpDown).Value = 100
+            .Tps(1).Value = 0
+            .Tps(2).Value = 50
+            .Tps(3).Value = 100
         End With
 
         xpos = 80
@@ -105,9 +105,9 @@ Partial Public Class Form1
         Pv2AngleTps1 = CreateMapLine("pv", GroupBoxPv2, xpos, ypos + 54 + 2, PvNrOfControls)
         Pv2Tps = CreateMapLine("tps", GroupBoxPv2, xpos - 48, ypos + (18 + 2), PvTpsNrOfControls)
         With Pv2Tps
-            CType(.Tps(1), NumericUpDown).Value = 0
-            CType(.Tps(2), NumericUpDown).Value = 50
-            CType(.Tps(3), NumericUpDown).Value = 100
+            .Tps(1).Value = 0
+            .Tps(2).Value = 50
+            .Tps(3).Value = 100
         End With
 
         xpos = 50
@@ -120,7 +120,7 @@ Partial Public Class Form1
         ' 15000.
         With SparkRpm
             For i = 1 To NrOfSparkControls
-                CType(.Rpm(i), NumericUpDown).Value = 7000 + (i * 1000)
+                .Rpm(i).Value = 7000 + (i * 1000)
             Next i
         End With
 
@@ -128,9 +128,9 @@ Partial Public Class Form1
             For i = 1 To NrOfSparkControls
                 ' The limits are set before Value because NumericUpDown rejects a Value outside
                 ' its Minimum to Maximum range.
-                CType(.Pv(i), NumericUpDown).Minimum = 30
-                CType(.Pv(i), NumericUpDown).Maximum = 120
-                CType(.Pv(i), NumericUpDown).Value = 100
+                .Pv(i).Minimum = 30
+                .Pv(i).Maximum = 120
+                .Pv(i).Value = 100
             Next i
         End With
 
@@ -244,7 +244,7 @@ Partial Public Class Form1
         'Remove software version and device type from from file
         ptr = 0
         Do While Not strData.Substring(ptr, 1) = ";"
-            ptr = CType(ptr + 1, UInteger)
+            ptr = ptr + 1
         Loop
 
         deviceType = strData.Substring(0, ptr)
@@ -258,7 +258,7 @@ Partial Public Class Form1
         ' and "ABCD" is passed on. The first colon always ends the header.
         ptr = 0
         Do While Not strData.Substring(ptr, 1) = ":"
-            ptr = CType(ptr + 1, UInteger)
+            ptr = ptr + 1
         Loop
         strData = strData.Substring(ptr + 1, strData.Length - (ptr + 1))
 
@@ -274,7 +274,6 @@ Partial Public Class Form1
         Dim strData As String = ""
         Dim i As UInteger
         Dim j As UInteger
-        Dim tmp As Byte
         Dim counter As Byte
         Dim buffer(0 To 2048) As Byte
 
@@ -652,41 +651,41 @@ end_tmr:
         For i = 11 To t Step -1
             If i < 11 Then
                 With Pv1Rpm
-                    CType(.Rpm(i), NumericUpDown).Enabled = False
+                    .Rpm(i).Enabled = False
                 End With
 
                 With Pv1AngleTps1
-                    CType(.Pv(i), NumericUpDown).Enabled = False
+                    .Pv(i).Enabled = False
                 End With
 
                 With Pv1AngleTps2
-                    CType(.Pv(i), NumericUpDown).Enabled = False
+                    .Pv(i).Enabled = False
                 End With
 
                 With Pv1AngleTps3
-                    CType(.Pv(i), NumericUpDown).Enabled = False
+                    .Pv(i).Enabled = False
                 End With
             End If
         Next
 
         For i = 1 To CInt(NrPvPoints1.Value)
             With Pv1Rpm
-                CType(.Rpm(i), NumericUpDown).Enabled = True
+                .Rpm(i).Enabled = True
             End With
 
             With Pv1AngleTps1
-                CType(.Pv(i), NumericUpDown).Enabled = True
+                .Pv(i).Enabled = True
             End With
 
             With Pv1AngleTps2
-                CType(.Pv(i), NumericUpDown).Enabled = True
+                .Pv(i).Enabled = True
             End With
 
             With Pv1AngleTps3
-                CType(.Pv(i), NumericUpDown).Enabled = True
+                .Pv(i).Enabled = True
             End With
 
-            CType(Pv1AngleTps3.Pv(i), NumericUpDown).Enabled = True
+            Pv1AngleTps3.Pv(i).Enabled = True
         Next
 
         PvDrawChart()
@@ -702,41 +701,41 @@ end_tmr:
         For i = 11 To t Step -1
             If i < 11 Then
                 With Pv2Rpm
-                    CType(.Rpm(i), NumericUpDown).Enabled = False
+                    .Rpm(i).Enabled = False
                 End With
 
                 With Pv2AngleTps1
-                    CType(.Pv(i), NumericUpDown).Enabled = False
+                    .Pv(i).Enabled = False
                 End With
 
                 With Pv2AngleTps2
-                    CType(.Pv(i), NumericUpDown).Enabled = False
+                    .Pv(i).Enabled = False
                 End With
 
                 With Pv2AngleTps3
-                    CType(.Pv(i), NumericUpDown).Enabled = False
+                    .Pv(i).Enabled = False
                 End With
             End If
         Next
 
         For i = 1 To CInt(NrPvPoints2.Value)
             With Pv2Rpm
-                CType(.Rpm(i), NumericUpDown).Enabled = True
+                .Rpm(i).Enabled = True
             End With
 
             With Pv2AngleTps1
-                CType(.Pv(i), NumericUpDown).Enabled = True
+                .Pv(i).Enabled = True
             End With
 
             With Pv2AngleTps2
-                CType(.Pv(i), NumericUpDown).Enabled = True
+                .Pv(i).Enabled = True
             End With
 
             With Pv2AngleTps3
-                CType(.Pv(i), NumericUpDown).Enabled = True
+                .Pv(i).Enabled = True
             End With
 
-            CType(Pv2AngleTps3.Pv(i), NumericUpDown).Enabled = True
+            Pv2AngleTps3.Pv(i).Enabled = True
         Next
 
         PvDrawChart()

@@ -11,15 +11,11 @@ Partial Public Class Form1
     ''' in turn to the IGN1, IGN2, PJ1, PJ2, PV1 and PV2 editor groups. Each group has its map
     ''' cells, the cell header label, the TPS breakpoint fields and the chart series. Each
     ''' ClassDrawIgnMap exposes its cells through indexed Angle, Pv, Tps and txt members starting at
-    ''' 1. Ign1Map, Ign1Nud and Ign1Lbl are reused as scratch references for every group, not only
-    ''' IGN1.
+    ''' 1.
     ''' </summary>
     Private Sub TpsEnable_CheckedChanged(sender As Object, e As EventArgs) Handles TpsEnable.CheckedChanged
         Dim k As Byte
         Dim j As Byte
-        Dim Ign1Map As ClassDrawIgnMap
-        Dim Ign1Nud As NumericUpDown
-        Dim Ign1Lbl As Label
 
         ' While FormLoadInit is 0 the handler returns at once, so setting TpsEnable.Checked during
         ' start-up leaves every editor and chart series as the designer or loader set them.
@@ -57,53 +53,31 @@ Partial Public Class Form1
 
             ' Each of the four IGN1 angle maps has 20 cells, indexed 1 to 20 through Angle; all
             ' four are revealed in the same pass.
-            For k = 1 To 20
-                Ign1Map = Ign1AngleTps1
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = True
-                Ign1Map = Ign1AngleTps2
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = True
-                Ign1Map = Ign1AngleTps3
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = True
-                Ign1Map = Ign1AngleTps4
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = True
+            For k = 1 To NrOfControls
+                Ign1AngleTps1.Angle(k).Visible = True
+                Ign1AngleTps2.Angle(k).Visible = True
+                Ign1AngleTps3.Angle(k).Visible = True
+                Ign1AngleTps4.Angle(k).Visible = True
             Next
             ' Only txt(1) of each map is toggled, which is the single label these maps show beside
             ' their cells.
-            Ign1Map = Ign1AngleTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Ign1AngleTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Ign1AngleTps3
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Ign1AngleTps4
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Ign1Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
+            Ign1AngleTps1.txt(1).Visible = True
+            Ign1AngleTps2.txt(1).Visible = True
+            Ign1AngleTps3.txt(1).Visible = True
+            Ign1AngleTps4.txt(1).Visible = True
+            Ign1Tps.txt(1).Visible = True
             ' Ign1Tps holds the five throttle breakpoints, Tps(1) to Tps(5), one for each IGN1
             ' curve.
-            For j = 1 To 5
-                Ign1Map = Ign1Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = True
+            For j = 1 To TpsNrOfControls
+                Ign1Tps.Tps(j).Visible = True
             Next
             For j = 0 To 3
                 Chart1.Series(j).Enabled = True
             Next
             Dim ValueStr As String
-            Ign1Map = Ign1Tps
-            Ign1Nud = Ign1Map.Tps(5)
             ' Assigning the Decimal Value to a String relies on implicit conversion; a breakpoint
             ' of 80 gives "80", so the legend reads "TPS 80%".
-            ValueStr = Ign1Nud.Value
+            ValueStr = Ign1Tps.Tps(5).Value
             ' Series 4 is renamed after the highest breakpoint, because in TPS mode it is one of
             ' five curves rather than the only one.
             Chart1.Series(4).Name = "TPS " + ValueStr + "%"
@@ -121,47 +95,25 @@ Partial Public Class Form1
             CheckBoxIgn2_G4.Checked = True
             CheckBoxIgn2_G5.Checked = True
 
-            ' The IGN2 angle maps reuse the IGN1 scratch variables; only the map objects differ.
-            For k = 1 To 20
-                Ign1Map = Ign2AngleTps1
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = True
-                Ign1Map = Ign2AngleTps2
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = True
-                Ign1Map = Ign2AngleTps3
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = True
-                Ign1Map = Ign2AngleTps4
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = True
+            ' The IGN2 angle maps get the same pass as the IGN1 maps.
+            For k = 1 To NrOfControls
+                Ign2AngleTps1.Angle(k).Visible = True
+                Ign2AngleTps2.Angle(k).Visible = True
+                Ign2AngleTps3.Angle(k).Visible = True
+                Ign2AngleTps4.Angle(k).Visible = True
             Next
-            Ign1Map = Ign2AngleTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Ign2AngleTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Ign2AngleTps3
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Ign2AngleTps4
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Ign2Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            For j = 1 To 5
-                Ign1Map = Ign2Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = True
+            Ign2AngleTps1.txt(1).Visible = True
+            Ign2AngleTps2.txt(1).Visible = True
+            Ign2AngleTps3.txt(1).Visible = True
+            Ign2AngleTps4.txt(1).Visible = True
+            Ign2Tps.txt(1).Visible = True
+            For j = 1 To TpsNrOfControls
+                Ign2Tps.Tps(j).Visible = True
             Next
             For j = 0 To 3
                 Chart2.Series(j).Enabled = True
             Next
-            Ign1Map = Ign2Tps
-            Ign1Nud = Ign1Map.Tps(5)
-            ValueStr = Ign1Nud.Value
+            ValueStr = Ign2Tps.Tps(5).Value
             ' As for Chart1, the legend of Chart2 series 4 takes the value of Tps(5), e.g. "TPS
             ' 100%" for a breakpoint of 100.
             Chart2.Series(4).Name = "TPS " + ValueStr + "%"
@@ -179,35 +131,21 @@ Partial Public Class Form1
 
             ' Pv(1) to Pv(10) are the ten cells of each PJ1 map; only the maps for the first two
             ' breakpoints are toggled here.
-            For j = 1 To 10
-                Ign1Map = Pj1PwTps1
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = True
-                Ign1Map = Pj1PwTps2
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = True
+            For j = 1 To PjNrOfControls
+                Pj1PwTps1.Pv(j).Visible = True
+                Pj1PwTps2.Pv(j).Visible = True
             Next
-            Ign1Map = Pj1PwTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Pj1PwTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Pj1Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
+            Pj1PwTps1.txt(1).Visible = True
+            Pj1PwTps2.txt(1).Visible = True
+            Pj1Tps.txt(1).Visible = True
             ' Pj1Tps carries three breakpoints, so its Tps fields run 1 to 3.
-            For j = 1 To 3
-                Ign1Map = Pj1Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = True
+            For j = 1 To PjTpsNrOfControls
+                Pj1Tps.Tps(j).Visible = True
             Next
             For j = 0 To 2
                 ChartPj1.Series(j).Enabled = True
             Next
-            Ign1Map = Pj1Tps
-            Ign1Nud = Ign1Map.Tps(3)
-            ValueStr = Ign1Nud.Value
+            ValueStr = Pj1Tps.Tps(3).Value
             ' The PJ1 series 2 legend is built from Tps(3) the same way as the ignition charts; a
             ' value of 60 gives "TPS 60%".
             ChartPj1.Series(2).Name = "TPS " + ValueStr + "%"
@@ -218,34 +156,20 @@ Partial Public Class Form1
             CheckBoxPj2_G1.Visible = True
             LabelPj2G.Visible = True
 
-            For j = 1 To 10
-                Ign1Map = Pj2PwTps1
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = True
-                Ign1Map = Pj2PwTps2
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = True
+            For j = 1 To PjNrOfControls
+                Pj2PwTps1.Pv(j).Visible = True
+                Pj2PwTps2.Pv(j).Visible = True
             Next
-            Ign1Map = Pj2PwTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Pj2PwTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Pj2Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            For j = 1 To 3
-                Ign1Map = Pj2Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = True
+            Pj2PwTps1.txt(1).Visible = True
+            Pj2PwTps2.txt(1).Visible = True
+            Pj2Tps.txt(1).Visible = True
+            For j = 1 To PjTpsNrOfControls
+                Pj2Tps.Tps(j).Visible = True
             Next
             For j = 0 To 1
                 ChartPj2.Series(j).Enabled = True
             Next
-            Ign1Map = Pj2Tps
-            Ign1Nud = Ign1Map.Tps(3)
-            ValueStr = Ign1Nud.Value
+            ValueStr = Pj2Tps.Tps(3).Value
             ' The PJ2 legend is taken from its own third breakpoint, Pj2Tps.Tps(3).
             ChartPj2.Series(2).Name = "TPS " + ValueStr + "%"
             'PV1
@@ -254,34 +178,20 @@ Partial Public Class Form1
             CheckBoxPv1_G1.Visible = True
             LabelPv1G.Visible = True
 
-            For j = 1 To 10
-                Ign1Map = Pv1AngleTps1
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = True
-                Ign1Map = Pv1AngleTps2
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = True
+            For j = 1 To PvNrOfControls
+                Pv1AngleTps1.Pv(j).Visible = True
+                Pv1AngleTps2.Pv(j).Visible = True
             Next
-            Ign1Map = Pv1AngleTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Pv1AngleTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Pv1Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            For j = 1 To 3
-                Ign1Map = Pv1Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = True
+            Pv1AngleTps1.txt(1).Visible = True
+            Pv1AngleTps2.txt(1).Visible = True
+            Pv1Tps.txt(1).Visible = True
+            For j = 1 To PvTpsNrOfControls
+                Pv1Tps.Tps(j).Visible = True
             Next
             For j = 0 To 1
                 ChartPv1.Series(j).Enabled = True
             Next
-            Ign1Map = Pv1Tps
-            Ign1Nud = Ign1Map.Tps(3)
-            ValueStr = Ign1Nud.Value
+            ValueStr = Pv1Tps.Tps(3).Value
             ' The PV1 series 2 legend takes its text from Pv1Tps.Tps(3).
             ChartPv1.Series(2).Name = "TPS " + ValueStr + "%"
 
@@ -291,34 +201,20 @@ Partial Public Class Form1
             CheckBoxPv2_G1.Visible = True
             LabelPv2G.Visible = True
 
-            For j = 1 To 10
-                Ign1Map = Pv2AngleTps1
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = True
-                Ign1Map = Pv2AngleTps2
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = True
+            For j = 1 To PvNrOfControls
+                Pv2AngleTps1.Pv(j).Visible = True
+                Pv2AngleTps2.Pv(j).Visible = True
             Next
-            Ign1Map = Pv2AngleTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Pv2AngleTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            Ign1Map = Pv2Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = True
-            For j = 1 To 3
-                Ign1Map = Pv2Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = True
+            Pv2AngleTps1.txt(1).Visible = True
+            Pv2AngleTps2.txt(1).Visible = True
+            Pv2Tps.txt(1).Visible = True
+            For j = 1 To PvTpsNrOfControls
+                Pv2Tps.Tps(j).Visible = True
             Next
             For j = 0 To 1
                 ChartPv2.Series(j).Enabled = True
             Next
-            Ign1Map = Pv2Tps
-            Ign1Nud = Ign1Map.Tps(3)
-            ValueStr = Ign1Nud.Value
+            ValueStr = Pv2Tps.Tps(3).Value
             ChartPv2.Series(2).Name = "TPS " + ValueStr + "%"
         Else
             ButtonCalibrateTpsClose.Enabled = False
@@ -333,39 +229,19 @@ Partial Public Class Form1
             Chart1.Series(4).Enabled = True
             ' The same 4 × 20 IGN1 cells shown in the other branch are hidden here, so the two
             ' branches stay symmetrical.
-            For k = 1 To 20
-                Ign1Map = Ign1AngleTps1
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = False
-                Ign1Map = Ign1AngleTps2
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = False
-                Ign1Map = Ign1AngleTps3
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = False
-                Ign1Map = Ign1AngleTps4
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = False
+            For k = 1 To NrOfControls
+                Ign1AngleTps1.Angle(k).Visible = False
+                Ign1AngleTps2.Angle(k).Visible = False
+                Ign1AngleTps3.Angle(k).Visible = False
+                Ign1AngleTps4.Angle(k).Visible = False
             Next
-            Ign1Map = Ign1AngleTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Ign1AngleTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Ign1AngleTps3
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Ign1AngleTps4
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Ign1Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            For j = 1 To 5
-                Ign1Map = Ign1Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = False
+            Ign1AngleTps1.txt(1).Visible = False
+            Ign1AngleTps2.txt(1).Visible = False
+            Ign1AngleTps3.txt(1).Visible = False
+            Ign1AngleTps4.txt(1).Visible = False
+            Ign1Tps.txt(1).Visible = False
+            For j = 1 To TpsNrOfControls
+                Ign1Tps.Tps(j).Visible = False
             Next
             ' Only series 0 to 3 are switched off, leaving series 4 as the sole IGN1 curve.
             For j = 0 To 3
@@ -378,39 +254,19 @@ Partial Public Class Form1
             PanelCopyUpDown2.Visible = False
             PanelIgn2_G.Visible = False
             Chart2.Series(4).Enabled = True
-            For k = 1 To 20
-                Ign1Map = Ign2AngleTps1
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = False
-                Ign1Map = Ign2AngleTps2
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = False
-                Ign1Map = Ign2AngleTps3
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = False
-                Ign1Map = Ign2AngleTps4
-                Ign1Nud = Ign1Map.Angle(k)
-                Ign1Nud.Visible = False
+            For k = 1 To NrOfControls
+                Ign2AngleTps1.Angle(k).Visible = False
+                Ign2AngleTps2.Angle(k).Visible = False
+                Ign2AngleTps3.Angle(k).Visible = False
+                Ign2AngleTps4.Angle(k).Visible = False
             Next
-            Ign1Map = Ign2AngleTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Ign2AngleTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Ign2AngleTps3
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Ign2AngleTps4
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Ign2Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            For j = 1 To 5
-                Ign1Map = Ign2Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = False
+            Ign2AngleTps1.txt(1).Visible = False
+            Ign2AngleTps2.txt(1).Visible = False
+            Ign2AngleTps3.txt(1).Visible = False
+            Ign2AngleTps4.txt(1).Visible = False
+            Ign2Tps.txt(1).Visible = False
+            For j = 1 To TpsNrOfControls
+                Ign2Tps.Tps(j).Visible = False
             Next
             For j = 0 To 3
                 Chart2.Series(j).Enabled = False
@@ -422,27 +278,15 @@ Partial Public Class Form1
             CheckBoxPj1_G1.Visible = False
             LabelPj1G.Visible = False
 
-            For j = 1 To 10
-                Ign1Map = Pj1PwTps1
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = False
-                Ign1Map = Pj1PwTps2
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = False
+            For j = 1 To PjNrOfControls
+                Pj1PwTps1.Pv(j).Visible = False
+                Pj1PwTps2.Pv(j).Visible = False
             Next
-            Ign1Map = Pj1PwTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Pj1PwTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Pj1Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            For j = 1 To 3
-                Ign1Map = Pj1Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = False
+            Pj1PwTps1.txt(1).Visible = False
+            Pj1PwTps2.txt(1).Visible = False
+            Pj1Tps.txt(1).Visible = False
+            For j = 1 To PjTpsNrOfControls
+                Pj1Tps.Tps(j).Visible = False
             Next
             ' Series 0 and 1 are switched off, and the remaining series 2 gets the plain "PJ 1"
             ' legend.
@@ -456,27 +300,15 @@ Partial Public Class Form1
             CheckBoxPj2_G1.Visible = False
             LabelPj2G.Visible = False
 
-            For j = 1 To 10
-                Ign1Map = Pj2PwTps1
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = False
-                Ign1Map = Pj2PwTps2
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = False
+            For j = 1 To PjNrOfControls
+                Pj2PwTps1.Pv(j).Visible = False
+                Pj2PwTps2.Pv(j).Visible = False
             Next
-            Ign1Map = Pj2PwTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Pj2PwTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Pj2Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            For j = 1 To 3
-                Ign1Map = Pj2Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = False
+            Pj2PwTps1.txt(1).Visible = False
+            Pj2PwTps2.txt(1).Visible = False
+            Pj2Tps.txt(1).Visible = False
+            For j = 1 To PjTpsNrOfControls
+                Pj2Tps.Tps(j).Visible = False
             Next
             For j = 0 To 1
                 ChartPj2.Series(j).Enabled = False
@@ -488,27 +320,15 @@ Partial Public Class Form1
             CheckBoxPv1_G1.Visible = False
             LabelPv1G.Visible = False
 
-            For j = 1 To 10
-                Ign1Map = Pv1AngleTps1
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = False
-                Ign1Map = Pv1AngleTps2
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = False
+            For j = 1 To PvNrOfControls
+                Pv1AngleTps1.Pv(j).Visible = False
+                Pv1AngleTps2.Pv(j).Visible = False
             Next
-            Ign1Map = Pv1AngleTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Pv1AngleTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Pv1Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            For j = 1 To 3
-                Ign1Map = Pv1Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = False
+            Pv1AngleTps1.txt(1).Visible = False
+            Pv1AngleTps2.txt(1).Visible = False
+            Pv1Tps.txt(1).Visible = False
+            For j = 1 To PvTpsNrOfControls
+                Pv1Tps.Tps(j).Visible = False
             Next
             For j = 0 To 1
                 ChartPv1.Series(j).Enabled = False
@@ -520,27 +340,15 @@ Partial Public Class Form1
             CheckBoxPv2_G1.Visible = False
             LabelPv2G.Visible = False
 
-            For j = 1 To 10
-                Ign1Map = Pv2AngleTps1
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = False
-                Ign1Map = Pv2AngleTps2
-                Ign1Nud = Ign1Map.Pv(j)
-                Ign1Nud.Visible = False
+            For j = 1 To PvNrOfControls
+                Pv2AngleTps1.Pv(j).Visible = False
+                Pv2AngleTps2.Pv(j).Visible = False
             Next
-            Ign1Map = Pv2AngleTps1
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Pv2AngleTps2
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            Ign1Map = Pv2Tps
-            Ign1Lbl = Ign1Map.txt(1)
-            Ign1Lbl.Visible = False
-            For j = 1 To 3
-                Ign1Map = Pv2Tps
-                Ign1Nud = Ign1Map.Tps(j)
-                Ign1Nud.Visible = False
+            Pv2AngleTps1.txt(1).Visible = False
+            Pv2AngleTps2.txt(1).Visible = False
+            Pv2Tps.txt(1).Visible = False
+            For j = 1 To PvTpsNrOfControls
+                Pv2Tps.Tps(j).Visible = False
             Next
             For j = 0 To 1
                 ChartPv2.Series(j).Enabled = False
@@ -577,8 +385,7 @@ Partial Public Class Form1
     Private Sub EnablePj1Pwm_CheckedChanged(sender As Object, e As EventArgs) Handles EnablePj1Pwm.CheckedChanged
         Dim i As Byte
         Dim j As Byte
-        Dim Ign1Map As ClassDrawIgnMap
-        Dim Ign1Nud As NumericUpDown
+        Dim cell As NumericUpDown
         ' Until PjChartInitialized is set, the series and cells may not be ready, so changes to
         ' the box before then are ignored.
         If PjChartInitialized = 0 Then
@@ -591,52 +398,43 @@ Partial Public Class Form1
                 ' FastLine joins the points directly, which suits a duty value that varies
                 ' smoothly across the ten cells.
                 ChartPj1.Series(i).ChartType = DataVisualization.Charting.SeriesChartType.FastLine
-                For j = 1 To 10
-                    Ign1Map = Pj1PwTps1
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 1
-                    Ign1Map = Pj1PwTps2
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 1
-                    Ign1Map = Pj1PwTps3
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 1
+                For j = 1 To PjNrOfControls
+                    Pj1PwTps1.Pv(j).Increment = 1
+                    Pj1PwTps2.Pv(j).Increment = 1
+                    Pj1PwTps3.Pv(j).Increment = 1
                 Next
             Else
                 ' StepLine draws each value as a flat level with a vertical jump, which matches
                 ' cells that hold only 0 or 100.
                 ChartPj1.Series(i).ChartType = DataVisualization.Charting.SeriesChartType.StepLine
-                For j = 1 To 10
-                    Ign1Map = Pj1PwTps1
-                    Ign1Nud = Ign1Map.Pv(j)
+                For j = 1 To PjNrOfControls
+                    cell = Pj1PwTps1.Pv(j)
                     ' An increment of 100 makes the spin arrows jump straight between the two
                     ' on/off values.
-                    Ign1Nud.Increment = 100
+                    cell.Increment = 100
                     ' Cells are rounded to the nearer end with 50 going up; for example, 49
                     ' becomes 0, 50 becomes 100 and 73 becomes 100. Changing Value raises the
                     ' control's ValueChanged event when the number differs.
-                    If Ign1Nud.Value < 50 Then
-                        Ign1Nud.Value = 0
+                    If cell.Value < 50 Then
+                        cell.Value = 0
                     Else
-                        Ign1Nud.Value = 100
+                        cell.Value = 100
                     End If
                     ' The second and third maps are snapped by the same rule, so all 30 PJ1 cells
                     ' end as 0 or 100.
-                    Ign1Map = Pj1PwTps2
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 100
-                    If Ign1Nud.Value < 50 Then
-                        Ign1Nud.Value = 0
+                    cell = Pj1PwTps2.Pv(j)
+                    cell.Increment = 100
+                    If cell.Value < 50 Then
+                        cell.Value = 0
                     Else
-                        Ign1Nud.Value = 100
+                        cell.Value = 100
                     End If
-                    Ign1Map = Pj1PwTps3
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 100
-                    If Ign1Nud.Value < 50 Then
-                        Ign1Nud.Value = 0
+                    cell = Pj1PwTps3.Pv(j)
+                    cell.Increment = 100
+                    If cell.Value < 50 Then
+                        cell.Value = 0
                     Else
-                        Ign1Nud.Value = 100
+                        cell.Value = 100
                     End If
                 Next
             End If
@@ -649,8 +447,7 @@ Partial Public Class Form1
     Private Sub EnablePj2Pwm_CheckedChanged(sender As Object, e As EventArgs) Handles EnablePj2Pwm.CheckedChanged
         Dim i As Byte
         Dim j As Byte
-        Dim Ign1Map As ClassDrawIgnMap
-        Dim Ign1Nud As NumericUpDown
+        Dim cell As NumericUpDown
         ' Like the PJ1 handler, this one does nothing until PjChartInitialized is nonzero.
         If PjChartInitialized = 0 Then
             Exit Sub
@@ -658,46 +455,37 @@ Partial Public Class Form1
         For i = 0 To 2
             If EnablePj2Pwm.Checked Then
                 ChartPj2.Series(i).ChartType = DataVisualization.Charting.SeriesChartType.FastLine
-                For j = 1 To 10
-                    Ign1Map = Pj2PwTps1
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 1
-                    Ign1Map = Pj2PwTps2
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 1
-                    Ign1Map = Pj2PwTps3
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 1
+                For j = 1 To PjNrOfControls
+                    Pj2PwTps1.Pv(j).Increment = 1
+                    Pj2PwTps2.Pv(j).Increment = 1
+                    Pj2PwTps3.Pv(j).Increment = 1
                 Next
             Else
                 ' On/off mode draws the PJ2 curves as steps, and the loop below snaps every cell.
                 ChartPj2.Series(i).ChartType = DataVisualization.Charting.SeriesChartType.StepLine
-                For j = 1 To 10
-                    Ign1Map = Pj2PwTps1
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 100
+                For j = 1 To PjNrOfControls
+                    cell = Pj2PwTps1.Pv(j)
+                    cell.Increment = 100
                     ' The threshold is the same as for PJ1: values below 50 become 0, others
                     ' become 100.
-                    If Ign1Nud.Value < 50 Then
-                        Ign1Nud.Value = 0
+                    If cell.Value < 50 Then
+                        cell.Value = 0
                     Else
-                        Ign1Nud.Value = 100
+                        cell.Value = 100
                     End If
-                    Ign1Map = Pj2PwTps2
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 100
-                    If Ign1Nud.Value < 50 Then
-                        Ign1Nud.Value = 0
+                    cell = Pj2PwTps2.Pv(j)
+                    cell.Increment = 100
+                    If cell.Value < 50 Then
+                        cell.Value = 0
                     Else
-                        Ign1Nud.Value = 100
+                        cell.Value = 100
                     End If
-                    Ign1Map = Pj2PwTps3
-                    Ign1Nud = Ign1Map.Pv(j)
-                    Ign1Nud.Increment = 100
-                    If Ign1Nud.Value < 50 Then
-                        Ign1Nud.Value = 0
+                    cell = Pj2PwTps3.Pv(j)
+                    cell.Increment = 100
+                    If cell.Value < 50 Then
+                        cell.Value = 0
                     Else
-                        Ign1Nud.Value = 100
+                        cell.Value = 100
                     End If
                 Next
             End If

@@ -7,9 +7,7 @@ Module PJChartMod
     ''' </summary>
     Public PjChartInitialized As Byte
     Public Sub PjChartInit()
-        Dim BusyTps As ClassDrawIgnMap
-        Dim WTps As NumericUpDown
-        Dim NameTps1 As String
+        Dim NameTps As String
         ' Grid lines fall every 500 rpm and labels every 1000. The X range itself is set on each
         ' redraw in PjDrawChart.
         Form1.ChartPj1.ChartAreas.Item(0).AxisX.Interval = 500
@@ -29,18 +27,16 @@ Module PJChartMod
 
         Form1.ChartPj1.ChartAreas.Item(0).Area3DStyle.IsRightAngleAxes = True
         For tps As Byte = 0 To 2
-            BusyTps = Form1.Pj1Tps
             ' Loop index 0-2 maps to the 1-based Tps entries 1-3, so series 0 takes its name from
             ' the first throttle box.
-            WTps = CType(BusyTps.Tps(tps + 1), NumericUpDown)
-            NameTps1 = CStr(WTps.Value)
+            NameTps = CStr(Form1.Pj1Tps.Tps(tps + 1).Value)
             ' Only series 1 and 2 are added, so series 0 must already be in the chart.
             ' PjChartRename and PjDrawChart rely on all three indexes existing.
             If tps > 0 Then
                 Form1.ChartPj1.Series.Add(CStr(tps))
             End If
             ' Example: a first throttle box holding 25 names series 0 "TPS 25%".
-            Form1.ChartPj1.Series.Item(tps).Name = "TPS " + NameTps1 + "%"
+            Form1.ChartPj1.Series.Item(tps).Name = "TPS " + NameTps + "%"
             ' With the switch on, points are joined by straight segments; off, StepLine holds each
             ' value flat until the next rpm point. The type is set only here in this module, so a
             ' later change of the switch needs this routine rerun to take effect.
@@ -68,13 +64,11 @@ Module PJChartMod
         Form1.ChartPj2.ChartAreas.Item(0).Area3DStyle.IsRightAngleAxes = True
         ' Same setup for the second channel, reading the Pj2 throttle boxes and switch.
         For tps As Byte = 0 To 2
-            BusyTps = Form1.Pj2Tps
-            WTps = CType(BusyTps.Tps(tps + 1), NumericUpDown)
-            NameTps1 = CStr(WTps.Value)
+            NameTps = CStr(Form1.Pj2Tps.Tps(tps + 1).Value)
             If tps > 0 Then
                 Form1.ChartPj2.Series.Add(CStr(tps))
             End If
-            Form1.ChartPj2.Series.Item(tps).Name = "TPS " + NameTps1 + "%"
+            Form1.ChartPj2.Series.Item(tps).Name = "TPS " + NameTps + "%"
             If Form1.EnablePj2Pwm.Checked = True Then
                 Form1.ChartPj2.Series.Item(tps).ChartType = DataVisualization.Charting.SeriesChartType.FastLine
             Else
@@ -89,35 +83,24 @@ Module PJChartMod
     ''' types alone. It indexes series 1 and 2, so PjChartInit must have run first.
     ''' </summary>
     Public Sub PjChartRename()
-        Dim BusyTps As ClassDrawIgnMap
-        Dim WTps As NumericUpDown
-        Dim NameTps1 As String
+        Dim NameTps As String
         For tps As Byte = 0 To 2
-            BusyTps = Form1.Pj1Tps
-            WTps = CType(BusyTps.Tps(tps + 1), NumericUpDown)
-            NameTps1 = CStr(WTps.Value)
-            Form1.ChartPj1.Series.Item(tps).Name = "TPS " + NameTps1 + "%"
+            NameTps = CStr(Form1.Pj1Tps.Tps(tps + 1).Value)
+            Form1.ChartPj1.Series.Item(tps).Name = "TPS " + NameTps + "%"
         Next tps
         For tps As Byte = 0 To 2
-            BusyTps = Form1.Pj2Tps
-            WTps = CType(BusyTps.Tps(tps + 1), NumericUpDown)
-            NameTps1 = CStr(WTps.Value)
-            Form1.ChartPj2.Series.Item(tps).Name = "TPS " + NameTps1 + "%"
+            NameTps = CStr(Form1.Pj2Tps.Tps(tps + 1).Value)
+            Form1.ChartPj2.Series.Item(tps).Name = "TPS " + NameTps + "%"
         Next tps
     End Sub
     Public Sub PjDrawChart()
-        Dim BusyTps As ClassDrawIgnMap
-        Dim WRpm As NumericUpDown
-        Dim WPwTps As NumericUpDown
         ' Twelve slots. Slots 1-10 hold the table breakpoints, and slots 0 and 11 are padding
         ' points that stretch each curve out to the axis edges.
         Dim PwM(11) As Decimal
         Dim Rpm(11) As UInt16
         ' pj1
-        BusyTps = Form1.Pj1Rpm
-        For rpm1 As Byte = 1 To 10
-            WRpm = CType(BusyTps.Rpm(rpm1), NumericUpDown)
-            Rpm(rpm1) = CUShort(WRpm.Value)
+        For i As Byte = 1 To Form1.PjNrOfControls
+            Rpm(i) = CUShort(Form1.Pj1Rpm.Rpm(i).Value)
         Next
         ' Pads 500 rpm before the first breakpoint and 1000 after the last. A Rpm(1) below 500 or
         ' a Rpm(10) above 64535 gives a result a UInt16 cannot hold.
@@ -136,10 +119,8 @@ Module PJChartMod
         Form1.ChartPj1.ChartAreas.Item(0).AxisX.Maximum = Rpm(10) + 1000
 
         'tps1
-        BusyTps = Form1.Pj1PwTps1
-        For rpm1 As Byte = 1 To 10
-            WPwTps = CType(BusyTps.Pv(rpm1), NumericUpDown)
-            PwM(rpm1) = WPwTps.Value
+        For i As Byte = 1 To Form1.PjNrOfControls
+            PwM(i) = Form1.Pj1PwTps1.Pv(i).Value
         Next
         ' Copies the end values outward so the curve runs flat from each edge to the first and
         ' last breakpoint.
@@ -149,10 +130,8 @@ Module PJChartMod
         ' three throttle series of this chart.
         Form1.ChartPj1.Series(0).Points.DataBindXY(Rpm, PwM)
         'tps2
-        BusyTps = Form1.Pj1PwTps2
-        For rpm1 As Byte = 1 To 10
-            WPwTps = CType(BusyTps.Pv(rpm1), NumericUpDown)
-            PwM(rpm1) = WPwTps.Value
+        For i As Byte = 1 To Form1.PjNrOfControls
+            PwM(i) = Form1.Pj1PwTps2.Pv(i).Value
         Next
         PwM(0) = PwM(1)
         PwM(11) = PwM(10)
@@ -160,22 +139,18 @@ Module PJChartMod
         ' never carry into this series.
         Form1.ChartPj1.Series(1).Points.DataBindXY(Rpm, PwM)
         'tps3
-        BusyTps = Form1.Pj1PwTps3
-        For rpm1 As Byte = 1 To 10
-            WPwTps = CType(BusyTps.Pv(rpm1), NumericUpDown)
-            PwM(rpm1) = WPwTps.Value
+        For i As Byte = 1 To Form1.PjNrOfControls
+            PwM(i) = Form1.Pj1PwTps3.Pv(i).Value
         Next
         PwM(0) = PwM(1)
         PwM(11) = PwM(10)
         Form1.ChartPj1.Series(2).Points.DataBindXY(Rpm, PwM)
 
         ' pj2
-        BusyTps = Form1.Pj2Rpm
         ' The second channel repeats the padding and clamping with its own breakpoints,
         ' overwriting the Rpm array that the first chart used.
-        For rpm1 As Byte = 1 To 10
-            WRpm = CType(BusyTps.Rpm(rpm1), NumericUpDown)
-            Rpm(rpm1) = CUShort(WRpm.Value)
+        For i As Byte = 1 To Form1.PjNrOfControls
+            Rpm(i) = CUShort(Form1.Pj2Rpm.Rpm(i).Value)
         Next
         Rpm(0) = Rpm(1) - 500
         Rpm(11) = Rpm(10) + 1000
@@ -187,29 +162,23 @@ Module PJChartMod
         Form1.ChartPj2.ChartAreas.Item(0).AxisX.Maximum = Rpm(10) + 1000
 
         'tps1
-        BusyTps = Form1.Pj2PwTps1
-        For rpm1 As Byte = 1 To 10
-            WPwTps = CType(BusyTps.Pv(rpm1), NumericUpDown)
-            PwM(rpm1) = WPwTps.Value
+        For i As Byte = 1 To Form1.PjNrOfControls
+            PwM(i) = Form1.Pj2PwTps1.Pv(i).Value
         Next
         PwM(0) = PwM(1)
         PwM(11) = PwM(10)
         ' Series 0 to 2 must exist here, which PjChartInit ensures by adding series 1 and 2.
         Form1.ChartPj2.Series(0).Points.DataBindXY(Rpm, PwM)
         'tps2
-        BusyTps = Form1.Pj2PwTps2
-        For rpm1 As Byte = 1 To 10
-            WPwTps = CType(BusyTps.Pv(rpm1), NumericUpDown)
-            PwM(rpm1) = WPwTps.Value
+        For i As Byte = 1 To Form1.PjNrOfControls
+            PwM(i) = Form1.Pj2PwTps2.Pv(i).Value
         Next
         PwM(0) = PwM(1)
         PwM(11) = PwM(10)
         Form1.ChartPj2.Series(1).Points.DataBindXY(Rpm, PwM)
         'tps3
-        BusyTps = Form1.Pj2PwTps3
-        For rpm1 As Byte = 1 To 10
-            WPwTps = CType(BusyTps.Pv(rpm1), NumericUpDown)
-            PwM(rpm1) = WPwTps.Value
+        For i As Byte = 1 To Form1.PjNrOfControls
+            PwM(i) = Form1.Pj2PwTps3.Pv(i).Value
         Next
         PwM(0) = PwM(1)
         PwM(11) = PwM(10)

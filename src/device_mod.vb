@@ -128,7 +128,6 @@ Module device_mod
         Dim obj As ClassDrawIgnMap
         Dim box As NumericUpDown
 
-        Dim desc As String = ""
         Try
             ' The label is cleared first because the loop appends one character per byte. The 16
             ' bytes at DESCRIPTION_ADDR become characters through Chr.
