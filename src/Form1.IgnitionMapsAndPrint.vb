@@ -4,8 +4,6 @@ Imports System.Drawing.Printing 'for the printdocument object class
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'ClassDrawIgnMap arrays
-
     ''' <summary>
     ''' Keeps the number of usable speed points in map 1 equal to the spinner value: it disables
     ''' every column above the value, enables every column up to it, then redraws the chart.

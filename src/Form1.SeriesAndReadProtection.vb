@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' Every checkbox handler follows one pattern: it returns while its chart's ready flag is 0,
     ''' and otherwise copies Checked into Enabled of one series. For example, once
